@@ -1,0 +1,89 @@
+Imports AxMSFlexGridLib
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class FenetreGestionBudgetEtablissementsPublics
+    Inherits System.Windows.Forms.Form
+
+    Private components As System.ComponentModel.IContainer
+
+    Friend WithEvents SplitContainer1 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer2 As System.Windows.Forms.SplitContainer
+    Friend WithEvents PagePrincipale As System.Windows.Forms.TabPage
+    Friend WithEvents PageTitresPerceptionEmis As System.Windows.Forms.TabPage
+    Friend WithEvents SplitContainer4 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GridTitresPerceptionsEmis As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents PageBudgets As System.Windows.Forms.TabPage
+    Friend WithEvents PageRecouvrements As System.Windows.Forms.TabPage
+    Friend WithEvents PageModats As System.Windows.Forms.TabPage
+    Friend WithEvents PageOHB As System.Windows.Forms.TabPage
+    Friend WithEvents PageRecettesOHB As System.Windows.Forms.TabPage
+    Friend WithEvents PageDepensesOHB As System.Windows.Forms.TabPage
+    Friend WithEvents SplitContainer3 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GridRecouvrements As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents EtiquetteEtiquetteID_Etablissement As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteId_Minister As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteAdresseEtablissement As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteEtablissement As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteMinister As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteCodification As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteCompteGeneral As System.Windows.Forms.Label
+    Friend WithEvents BoutonChangerEtablissement As System.Windows.Forms.Button
+    Friend WithEvents GroupeDetailsEtablissement As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupeDetailsUtilisateur As System.Windows.Forms.GroupBox
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents EtiquetteEtiquetteNomUtilisateur As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquettePrenomUtilisateur As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteId_Utilisateur As System.Windows.Forms.Label
+    Friend WithEvents BoutonAjouterTitredePerceptionEmis As System.Windows.Forms.Button
+    Friend WithEvents SplitContainer5 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GridRecettesHortBudgetaires As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents BoutonModfierRecetteHortBudgetaire As System.Windows.Forms.Button
+    Friend WithEvents BoutonNouvelleRecetteHortBudgetaire As System.Windows.Forms.Button
+    Friend WithEvents SplitContainer6 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GridDepensesHortsBudgetaires As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents BoutonModifierDepenseHortBudget As System.Windows.Forms.Button
+    Friend WithEvents BoutonNouveauDepenseHortBudget As System.Windows.Forms.Button
+    Friend WithEvents BoutonAjouterRecouvrement As System.Windows.Forms.Button
+    Friend WithEvents BoutonTitreAnnulation As System.Windows.Forms.Button
+    Friend WithEvents SplitContainer7 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GridMondats As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents Button6 As System.Windows.Forms.Button
+    Friend WithEvents BoutonAjouterBudget As System.Windows.Forms.Button
+    Friend WithEvents GridBudgets As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents BoutonModifierBudget As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents EtiquetteEtiquetteAnneGestion As System.Windows.Forms.Label
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents SplitContainer8 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer9 As System.Windows.Forms.SplitContainer
+    Friend WithEvents CahierDetailsMondats As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents GridDetailsMondat As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents GridComptesCreditesMondat As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents EtiquetteEtiquetteSolde As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteDepense As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteRecette As System.Windows.Forms.Label
+    Friend WithEvents EtiquetteEtiquetteReliquat As System.Windows.Forms.Label
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents SplitContainer10 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer11 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer12 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer13 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GridDetailsBudgets As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents SplitContainer14 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer15 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer16 As System.Windows.Forms.SplitContainer
+    Friend WithEvents BoutonModifierTitrePercetionEmis As System.Windows.Forms.Button
+    Friend WithEvents SplitContainer17 As System.Windows.Forms.SplitContainer
+    Friend WithEvents SplitContainer18 As System.Windows.Forms.SplitContainer
+    Friend WithEvents GridRecouvrementsTitrePerceptionEmis As AxMSFlexGridLib.AxMSFlexGrid
+    Friend WithEvents BoutonModifierRecouvrementTitreAnnulation As System.Windows.Forms.Button
+End Class
