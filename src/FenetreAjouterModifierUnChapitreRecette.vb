@@ -518,7 +518,7 @@ Public Class FenetreAjouterModifierUnChapitreRecette
 
                 ' Je prend les donners 
                 .Codification = ZoneTexteCodification.Text
-                .c = ZoneTexteChapitreRecette.Text
+                .Libelle = ZoneTexteChapitreRecette.Text
                 .ID_ArticleBudgetaire = EtiquetteID_Article.Text
                 .ID_Minister = EtiquetteID_Minister.Text
                 ' In add mode the identification still comes from the hidden label, so the caller

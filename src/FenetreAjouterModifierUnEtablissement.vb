@@ -252,7 +252,7 @@ Public Class FenetreAjouterModifierUnEtablissement
     ''' </summary>
     Private Sub BoutonEnregistrer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonEnregistrer.Click
 
-        Dim Validation As Boolean = Vrai
+        Dim Validation As Boolean = True
         Dim validationzonetext As Boolean
         Dim Message As String = ""
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
@@ -303,32 +303,32 @@ Public Class FenetreAjouterModifierUnEtablissement
         ' example, if the address and the code are both empty, the code message is shown and focus
         ' goes to the code box. Codes, the account and the ids are checked with 10; the name, the
         ' address and the minister name are checked with 50.
-        If validationzonetext = Faux Then
-            ReponseValidationZoneTextCompteGeneral = Faux
+        If validationzonetext = False Then
+            ReponseValidationZoneTextCompteGeneral = False
             Message = MessageErreurZoneTextCompteGeneral
         ElseIf validationzonetext = True Then
             ReponseValidationZoneTextCompteGeneral = True
         End If
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
         validationzonetext = Texte_Texte(ZoneTexteAdresse.Text, 50)
-        If validationzonetext = Faux Then
-            ReponseValidationZoneTextAdresse = Faux
+        If validationzonetext = False Then
+            ReponseValidationZoneTextAdresse = False
             Message = MessageErreurZoneTextAdresse
         ElseIf validationzonetext = True Then
             ReponseValidationZoneTextAdresse = True
         End If
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
         validationzonetext = Texte_Texte(ZoneTexteEtablissement.Text, 50)
-        If validationzonetext = Faux Then
-            ReponseValidationZoneTextEtablissement = Faux
+        If validationzonetext = False Then
+            ReponseValidationZoneTextEtablissement = False
             Message = MessageErreurZoneTextEtablissement
         ElseIf validationzonetext = True Then
             ReponseValidationZoneTextEtablissement = True
         End If
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
         validationzonetext = Texte_Texte(ZoneTexteCodification.Text, 10)
-        If validationzonetext = Faux Then
-            ReponseValidationZoneTexteCodification = Faux
+        If validationzonetext = False Then
+            ReponseValidationZoneTexteCodification = False
             Message = MessageErreurZoneTextCodification
         ElseIf validationzonetext = True Then
             ReponseValidationZoneTexteCodification = True
@@ -337,8 +337,8 @@ Public Class FenetreAjouterModifierUnEtablissement
         validationzonetext = Texte_Liste(ListeZoneTexteMinisters.Text, ListeZoneTexteMinisters)
         ' Texte_Liste receives the combo itself as well as its text, so this check can depend on
         ' the list's items and not only on what was typed.
-        If validationzonetext = Faux Then
-            ReponseValidationListeZoneText_Ministers = Faux
+        If validationzonetext = False Then
+            ReponseValidationListeZoneText_Ministers = False
             Message = MessageErreurListeZoneText_Ministers
         ElseIf validationzonetext = True Then
             ReponseValidationListeZoneText_Ministers = True
@@ -348,8 +348,8 @@ Public Class FenetreAjouterModifierUnEtablissement
         validationzonetext = Texte_Liste(ListeZoneTexteID_Ministers.Text, ListeZoneTexteID_Ministers)
         ' The id list is hidden but still required here. It is filled alongside the visible name
         ' list.
-        If validationzonetext = Faux Then
-            ReponseValidationListeZoneTextID_Ministers = Faux
+        If validationzonetext = False Then
+            ReponseValidationListeZoneTextID_Ministers = False
             Message = MessageErreurListeZoneTextID_Ministers
         ElseIf validationzonetext = True Then
             ReponseValidationListeZoneTextID_Ministers = True
@@ -358,24 +358,24 @@ Public Class FenetreAjouterModifierUnEtablissement
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
         validationzonetext = Texte_Texte(EtiquetteMinister.Text, 50)
         ' These three label checks cover values the user cannot type.
-        If validationzonetext = Faux Then
-            ReponseValidationZoneTextMinister = Faux
+        If validationzonetext = False Then
+            ReponseValidationZoneTextMinister = False
             Message = MessageErreurZoneTextMinister
         ElseIf validationzonetext = True Then
             ReponseValidationZoneTextMinister = True
         End If
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
         validationzonetext = Texte_Texte(EtiquetteId_Minister.Text, 10)
-        If validationzonetext = Faux Then
-            ReponseValidationZoneTextId_Minister = Faux
+        If validationzonetext = False Then
+            ReponseValidationZoneTextId_Minister = False
             Message = MessageErreurZoneTextId_Minister
         ElseIf validationzonetext = True Then
             ReponseValidationZoneTextId_Minister = True
         End If
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
         validationzonetext = Texte_Texte(EtiquetteIdentification.Text, 10)
-        If validationzonetext = Faux Then
-            ReponseValidationZoneText_Identification = Faux
+        If validationzonetext = False Then
+            ReponseValidationZoneText_Identification = False
             Message = MessageErreurZoneText_Identification
         ElseIf validationzonetext = True Then
             ReponseValidationZoneText_Identification = True
@@ -391,7 +391,7 @@ Public Class FenetreAjouterModifierUnEtablissement
         '::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::::
 
 
-        If Validation = Faux Then
+        If Validation = False Then
             ' Focus follows the message chosen above. Messages for the read-only labels fall
             ' through to Case Else, so no field gets focus for them.
             Select Case Message

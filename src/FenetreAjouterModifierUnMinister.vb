@@ -106,7 +106,7 @@ Public Class FenetreAjouterModifierUnMinister
       Else
          Dim unMinister As Operations_Sur_Tableau_Ministers.Minister
          'DONC CHAMPS OK ON A LE DROIIT D'ENREGISTRER
-         unMinister.f = ZoneTexteMinister.Text
+         unMinister.Designation = ZoneTexteMinister.Text
          unMinister.Identification = EtiquetteIdentification.Text
          ' Edit or add is chosen from the title text alone. The designer default
          ' "Ajouter/Modifier" contains "Modifier", so add mode needs the caller to set a title

@@ -174,7 +174,7 @@ Public Class FenetreAjouterModifierUneRubrique
 
         With Rubrique_Pret_A_Enregistrer
 
-            .Nomination = ZoneTexteRubrique.Text
+            .Rubrique = ZoneTexteRubrique.Text
             .Codification = ZoneTexteCodification.Text
             .Identification = EtiquetteIdentification.Text
 

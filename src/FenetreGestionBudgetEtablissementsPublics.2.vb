@@ -178,7 +178,7 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         Operations_Sur_Tableau_Chapitres_Recettes.Charger_Un_Chapitre_Recette(GridTitresPerceptionsEmis.TextMatrix(GridTitresPerceptionsEmis.Row, 2))
         ' ChapitreRecetteCharger was loaded from column 2 of the titles grid, so that column
         ' must hold the revenue chapter id.
-        My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis.ListeZoneTexteChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Legende
+        My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis.ListeZoneTexteChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Libelle
         My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis.ListeZoneTexteID_ChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Identification
 
         My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis.ShowDialog()
@@ -213,7 +213,7 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         ' comes from the current row of the titles grid, which is the row whose recoveries
         ' fill GridRecouvrementsTitrePerceptionEmis.
         Operations_Sur_Tableau_Titres_Perceptions_Emis.Charger_Un_Titre_Perception_Emis(GridTitresPerceptionsEmis.TextMatrix(GridTitresPerceptionsEmis.Row, 0))
-        My.Forms.FenetreAjouterModifierUnRecouvrement.ListeZoneTexteTitresPerceptionsEmis.Text = Operations_Sur_Tableau_Titres_Perceptions_Emis.TitrePerceptionEmisCharger.Legende
+        My.Forms.FenetreAjouterModifierUnRecouvrement.ListeZoneTexteTitresPerceptionsEmis.Text = Operations_Sur_Tableau_Titres_Perceptions_Emis.TitrePerceptionEmisCharger.i
         My.Forms.FenetreAjouterModifierUnRecouvrement.ListeZoneTexteID_TitresPerceptionsEmis.Text = Operations_Sur_Tableau_Titres_Perceptions_Emis.TitrePerceptionEmisCharger.Identification
 
         'D : on charge la valeur de zone de texte ID_ChapitreRecette pour connaitre le Id de cette chapitre et les afficher dans la case correspondante dans la fenetre
@@ -223,7 +223,7 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         ' Here the chapter is loaded from the title's ID_ChapitreRecette, not from a grid
         ' column.
         My.Forms.FenetreAjouterModifierUnRecouvrement.ListeZoneTexteID_ChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Identification
-        My.Forms.FenetreAjouterModifierUnRecouvrement.ListeZoneTexteChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Legende
+        My.Forms.FenetreAjouterModifierUnRecouvrement.ListeZoneTexteChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Libelle
         '5 - On montre la page
         My.Forms.FenetreAjouterModifierUnRecouvrement.ShowDialog()
 

@@ -290,7 +290,7 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
 
             FenetreAjouterModifierUnRecouvrement.ListeZoneTexteID_ChapitresRecettes.Text = ChapitreRecetteCharger.Identification
 
-            FenetreAjouterModifierUnRecouvrement.ListeZoneTexteChapitresRecettes.Text = ChapitreRecetteCharger.c
+            FenetreAjouterModifierUnRecouvrement.ListeZoneTexteChapitresRecettes.Text = ChapitreRecetteCharger.Libelle
 
             FenetreAjouterModifierUnRecouvrement.ShowDialog()
 

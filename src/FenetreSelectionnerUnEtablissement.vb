@@ -432,7 +432,7 @@ Public Class FenetreSelectionnerUnEtablissement
                 FenetreAjouterModifierUnEtablissement.ListeZoneTexteMinisters.Text = "."
             Case B_OUI
                 FenetreAjouterModifierUnEtablissement.ListeZoneTexteID_Ministers.Text = MinisterCharger.Identification
-                FenetreAjouterModifierUnEtablissement.ListeZoneTexteMinisters.Text = MinisterCharger.Minister
+                FenetreAjouterModifierUnEtablissement.ListeZoneTexteMinisters.Text = MinisterCharger.Designation
         End Select
         ' ShowDialog blocks until the add or edit dialog closes. This form is then activated
         ' again, and the Activated handler reloads the lists, so the new or changed institution
@@ -462,7 +462,7 @@ Public Class FenetreSelectionnerUnEtablissement
                 FenetreAjouterModifierUnEtablissement.ListeZoneTexteMinisters.Text = "."
             Case B_OUI
                 FenetreAjouterModifierUnEtablissement.ListeZoneTexteID_Ministers.Text = MinisterCharger.Identification
-                FenetreAjouterModifierUnEtablissement.ListeZoneTexteMinisters.Text = MinisterCharger.Minister
+                FenetreAjouterModifierUnEtablissement.ListeZoneTexteMinisters.Text = MinisterCharger.Designation
         End Select
         FenetreAjouterModifierUnEtablissement.ShowDialog()
     End Sub

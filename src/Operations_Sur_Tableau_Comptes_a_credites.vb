@@ -221,7 +221,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
         End With
     End Sub
     '
-    Public Sub Proposer_Un_Compte_a_credite_Plus_Court(ByVal Fenetre, ByVal Texte As String)
+    Public Sub Proposer_Un_Compte_a_credite_Plus_Court(ByVal Fenetre As Object, ByVal Texte As String)
         With Fenetre
             'Chercher Le Plus Court Compteacredite Qui Commence Par Le Texte.
             If Rechercher_Le_Compte_a_credite_Court(Texte) = 0 Then
@@ -321,7 +321,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
         RecordsetUnCompteacredite.Close()
     End Function
     '
-    Public Function Charger_Un_Compte_a_credite_A_Modifier(ByVal Identification As String, ByVal FenetreAjouterModifier) As Boolean
+    Public Function Charger_Un_Compte_a_credite_A_Modifier(ByVal Identification As String, ByVal FenetreAjouterModifier As Object) As Boolean
         Ouvrir_Compte_a_credite(Identification)
         If RecordsetUnCompteacredite.EOF Then
             'Anomalie: Le Compteacredite N'as Pas etais Trouver.
@@ -345,7 +345,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
         End If
     End Function
     '
-    Public Function Charger_Un_Compte_a_credite_A_Modifier_Mixte(ByVal Identification As String, ByVal FenetreAjouterModifier) As Boolean
+    Public Function Charger_Un_Compte_a_credite_A_Modifier_Mixte(ByVal Identification As String, ByVal FenetreAjouterModifier As Object) As Boolean
         Ouvrir_Compte_a_credite(Identification)
         If RecordsetUnCompteacredite.EOF Then
             'Anomalie: Le Compteacredite N'as Pas etais Trouver.
@@ -368,7 +368,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
         End If
     End Function
     '
-    Public Function Selection_Un_Compte_a_credite(ByVal Identification As String, ByVal FenetreSelectionner) As Boolean
+    Public Function Selection_Un_Compte_a_credite(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
         Ouvrir_Compte_a_credite(Identification)
         If RecordsetUnCompteacredite.EOF Then
             'Anomalie: Le Compteacredite N'as Pas etais Trouver.
@@ -388,7 +388,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
         RecordsetUnCompteacredite.Close()
     End Function
     '
-    Public Function Selection_Un_Compte_a_credite_Mixte(ByVal Identification As String, ByVal FenetreSelectionner) As Boolean
+    Public Function Selection_Un_Compte_a_credite_Mixte(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
         Ouvrir_Compte_a_credite(Identification)
         If RecordsetUnCompteacredite.EOF Then
             'Anomalie: Le Compteacredite N'as Pas etais Trouver.

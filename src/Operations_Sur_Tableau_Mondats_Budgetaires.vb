@@ -225,7 +225,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
     ''' Completes the typed Numero from the best match. Typing "12" when 1234 is found puts "1234"
     ''' in the box and selects "34", so the next key typed replaces the suggested part.
     ''' </summary>
-    Public Sub Proposer_Un_Mondat_Budgetaire_Plus_Court(ByVal Fenetre, ByVal Texte As String)
+    Public Sub Proposer_Un_Mondat_Budgetaire_Plus_Court(ByVal Fenetre As Object, ByVal Texte As String)
         If Rechercher_Le_Mondat_Budgetaire_Court(Texte) = False Then
             ' "00000" marks that no order matches the typed text.
             Fenetre.EtiquetteID_Numero.Text = "00000"
@@ -334,7 +334,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
     ''' The window is late bound, so it must have controls with exactly these names or the call
     ''' fails at run time. Returns False and blanks the fields when the order is not found.
     ''' </summary>
-    Public Function Charger_Un_Mondat_Budgetaire_A_Modifier(ByVal Identification As String, ByVal FenetreAjouterModifier) As Boolean
+    Public Function Charger_Un_Mondat_Budgetaire_A_Modifier(ByVal Identification As String, ByVal FenetreAjouterModifier As Object) As Boolean
         Ouvrir_Mondat_Budgetaire(Identification)
         If RecordsetUnMondatBudgetaire.EOF Then
             FenetreAjouterModifier.EtiquetteIdentification.Text = "00000"
@@ -360,7 +360,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
     ''' Same as Charger_Un_Mondat_Budgetaire_A_Modifier but for windows whose identification label
     ''' is EtiquetteID_Numero.
     ''' </summary>
-    Public Function Charger_Un_Mondat_Budgetaire_A_Modifier_Mixte(ByVal Identification As String, ByVal FenetreAjouterModifier) As Boolean
+    Public Function Charger_Un_Mondat_Budgetaire_A_Modifier_Mixte(ByVal Identification As String, ByVal FenetreAjouterModifier As Object) As Boolean
         Ouvrir_Mondat_Budgetaire(Identification)
         If RecordsetUnMondatBudgetaire.EOF Then
             FenetreAjouterModifier.EtiquetteID_Numero.Text = "00000"
@@ -381,7 +381,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
         End If
     End Function
 
-    Public Function Selection_Un_Mondat_Budgetaire(ByVal Identification As String, ByVal FenetreSelectionner) As Boolean
+    Public Function Selection_Un_Mondat_Budgetaire(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
 
         Ouvrir_Mondat_Budgetaire(Identification)
         If RecordsetUnMondatBudgetaire.EOF Then
@@ -404,7 +404,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
     End Function
 
 
-    Public Function Selection_Un_Mondat_Budgetaire_Mixte(ByVal Identification As String, ByVal FenetreSelectionner) As Boolean
+    Public Function Selection_Un_Mondat_Budgetaire_Mixte(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
 
         Ouvrir_Mondat_Budgetaire(Identification)
         If RecordsetUnMondatBudgetaire.EOF Then

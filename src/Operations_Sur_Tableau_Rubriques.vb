@@ -199,7 +199,7 @@ Module Operations_Sur_Tableau_Rubriques
         FenetreSelectionner.EtiquetteRubrique.Text = ""
     End Sub
 
-    Public Sub Proposer_Une_Rubrique_Plus_Court(ByVal Fenetre, ByVal Texte As String)
+    Public Sub Proposer_Une_Rubrique_Plus_Court(ByVal Fenetre As Object, ByVal Texte As String)
 
         ' With no match, only the identification label changes, to "00000". The other fields keep
         ' what they showed.
@@ -300,7 +300,7 @@ Module Operations_Sur_Tableau_Rubriques
     ''' Writes EtiquetteIdentification. The _Mixte variant is the same except it writes
     ''' EtiquetteID_Rubrique.
     ''' </summary>
-    Public Function Charger_Une_Rubrique_A_Modifier(ByVal Identification As String, ByVal FenetreAjouterModifier) As Boolean
+    Public Function Charger_Une_Rubrique_A_Modifier(ByVal Identification As String, ByVal FenetreAjouterModifier As Object) As Boolean
 
         Ouvrir_Rubrique(Identification)
         With RecordsetUneRubrique
@@ -320,7 +320,7 @@ Module Operations_Sur_Tableau_Rubriques
         Return True
     End Function
 
-    Public Function Charger_Une_Rubrique_A_Modifier_Mixte(ByVal Identification As String, ByVal FenetreAjouterModifier) As Boolean
+    Public Function Charger_Une_Rubrique_A_Modifier_Mixte(ByVal Identification As String, ByVal FenetreAjouterModifier As Object) As Boolean
 
         Ouvrir_Rubrique(Identification)
         With RecordsetUneRubrique
@@ -345,7 +345,7 @@ Module Operations_Sur_Tableau_Rubriques
     ''' The window is late-bound. Its controls are looked up by name at run time, and a miss writes
     ''' EtiquetteID_Rubrique while a hit writes EtiquetteIdentification, so the window needs both.
     ''' </summary>
-    Public Function Selection_Une_Rubrique(ByVal Identification As String, ByVal FenetreSelectionner) As Boolean
+    Public Function Selection_Une_Rubrique(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
 
         Ouvrir_Rubrique(Identification)
         With RecordsetUneRubrique
@@ -364,7 +364,7 @@ Module Operations_Sur_Tableau_Rubriques
         RecordsetUneRubrique.Close()
     End Function
 
-    Public Function Selection_Une_Rubrique_Mixte(ByVal Identification As String, ByVal FenetreSelectionner) As Boolean
+    Public Function Selection_Une_Rubrique_Mixte(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
 
         Ouvrir_Rubrique(Identification)
         With RecordsetUneRubrique
