@@ -17,6 +17,10 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         ' while the Activated handler opens the login form.
         If (EtiquetteID_Etablissement.Text = ".") And (EtiquetteId_Utilisateur.Text = ".") Or (EtiquetteID_Etablissement.Text <> ".") And (EtiquetteId_Utilisateur.Text = ".") Then
 
+            FenetreAjouterModifierUnUtilisateur.EtiquetteFenetre.Text = "Ajouter un utilisateur"
+
+            FenetreAjouterModifierUnUtilisateur.Etiquetteidentification.Text = "00000"
+
             FenetreAjouterModifierUnUtilisateur.ShowDialog()
 
 
@@ -151,6 +155,10 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         EtiquetteNomUtilisateur.Text = ""
 
         EtiquettePrenomUtilisateur.Text = ""
+
+        FenetreConnexionUtilisateur.EtiquetteFenetre.Text = "Connecter"
+
+        FenetreConnexionUtilisateur.Etiquetteidentification.Text = "00000"
 
         FenetreConnexionUtilisateur.ShowDialog()
 
