@@ -579,7 +579,7 @@ Public Class FenetreAjouterModifierUnChapitreRecette
         ' Je synchronise la liste des articles budgetaires
         ' et la liste des identificateurs d'articles budgetaires
 
-        Synchroniser_Listes_Zone_de_Texte_Articles_Budgetaires(Me.ListeZoneTexteID_ArticlesBudgetaires, Me.ListeZoneTexteArticlesBudgetaires, EtiquetteEtiquetteID_Article, EtiquetteEtiquetteArticle)
+        Synchroniser_Listes_Zone_de_Texte_Articles_Budgetaires(Me.ListeZoneTexteID_ArticlesBudgetaires, Me.ListeZoneTexteArticlesBudgetaires, EtiquetteID_Article, EtiquetteArticle)
 
     End Sub
 

@@ -86,7 +86,7 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         'A on attribue l'identification de l'établissement sur lequel on travaille, à la fenêtre fenetre_ajouter_modifier_un_detail_compte_a_credite
         My.Forms.FenetreAjouterModifierUneOperationsurCompteaCredite.EtiquetteID_Etablissement.Text = EtiquetteID_Etablissement.Text
         'B on attribue , par défaut, au cadre identification de la fenêtre fenetre_ajouter_modifier_un_detail_compte_a_credite, une str vide
-        My.Forms.FenetreAjouterModifierUneOperationsurCompteaCredite.EtiquetteEtiquetteIdentification.Text = "....."
+        My.Forms.FenetreAjouterModifierUneOperationsurCompteaCredite.EtiquetteIdentification.Text = "....."
 
 
         'C : on charge le mondat charger
@@ -157,6 +157,18 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
 
     Private Sub BoutonModifierDepenseHortBudget_Click(sender As Object, e As EventArgs) Handles BoutonModifierDepenseHortBudget.Click
 
+        My.Forms.FenetreAjouterModifierUneDepenseHortBudgetaire.EtiquetteFenetre.Text = "Modifier la depense hort budget"
+
+        If Charger_Une_Depense_Hort_Budgetaire_A_Modifier(GridDepensesHortsBudgetaires.TextMatrix(GridDepensesHortsBudgetaires.Row, 0), My.Forms.FenetreAjouterModifierUneDepenseHortBudgetaire) = True Then
+
+            Selection_Une_Rubrique_Mixte(My.Forms.FenetreAjouterModifierUneDepenseHortBudgetaire.EtiquetteID_Rubrique.Text, My.Forms.FenetreAjouterModifierUneDepenseHortBudgetaire)
+
+            Selection_Une_Recette_Hort_Budgetaire_Mixte(My.Forms.FenetreAjouterModifierUneDepenseHortBudgetaire.EtiquetteID_Recette.Text, My.Forms.FenetreAjouterModifierUneDepenseHortBudgetaire)
+
+            My.Forms.FenetreAjouterModifierUneDepenseHortBudgetaire.ShowDialog()
+
+        End If
+
     End Sub
 
     Private Sub SplitContainer10_Panel1_Paint(sender As Object, e As PaintEventArgs) Handles SplitContainer10.Paint
@@ -168,6 +180,7 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         ' The title must load first, because the chapter selection below reads
         ' TitrePerceptionEmisCharger.ID_ChapitreRecette.
         If Not Operations_Sur_Tableau_Titres_Perceptions_Emis.Charger_Un_Titre_Perception_Emis_A_Modifier(GridTitresPerceptionsEmis.TextMatrix(GridTitresPerceptionsEmis.Row, 0), My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis) Then Return
+        Operations_Sur_Tableau_Titres_Perceptions_Emis.Charger_Un_Titre_Perception_Emis(GridTitresPerceptionsEmis.TextMatrix(GridTitresPerceptionsEmis.Row, 0))
         ' The return values of the minister and establishment selections are ignored, so the
         ' dialog opens even if they find nothing.
         Operations_Sur_Tableau_Ministers.Selection_Un_Minister_Mixte(EtiquetteId_Minister.Text, My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis)
@@ -175,9 +188,7 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
         Operations_Sur_Tableau_Chapitres_Recettes.Selection_Un_Chapitre_Recette_Mixte(Operations_Sur_Tableau_Titres_Perceptions_Emis.TitrePerceptionEmisCharger.ID_ChapitreRecette, My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis)
 
         'B : on charge la valeur de zone de texte Liste chapitreRecette pour connaitre la legende de cette chapitre et les afficher dans la case correspondante dans la fenetre
-        Operations_Sur_Tableau_Chapitres_Recettes.Charger_Un_Chapitre_Recette(GridTitresPerceptionsEmis.TextMatrix(GridTitresPerceptionsEmis.Row, 2))
-        ' ChapitreRecetteCharger was loaded from column 2 of the titles grid, so that column
-        ' must hold the revenue chapter id.
+        Operations_Sur_Tableau_Chapitres_Recettes.Charger_Un_Chapitre_Recette(Operations_Sur_Tableau_Titres_Perceptions_Emis.TitrePerceptionEmisCharger.ID_ChapitreRecette)
         My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis.ListeZoneTexteChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Libelle
         My.Forms.FenetreAjouterModifierUnTitrePerceptionEmis.ListeZoneTexteID_ChapitresRecettes.Text = Operations_Sur_Tableau_Chapitres_Recettes.ChapitreRecetteCharger.Identification
 

@@ -27,4 +27,8 @@ Partial Public Class FenetreSupprimerMondatBudgetaire
 
         Dispose()
     End Sub
+
+    Private Sub BoutonAnnuler_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BoutonAnnuler.Click
+        Dispose()
+    End Sub
 End Class

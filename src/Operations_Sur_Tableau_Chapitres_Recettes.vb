@@ -210,7 +210,7 @@ Module Operations_Sur_Tableau_Chapitres_Recettes
 
         Dim Appliquer As Boolean = True
         'Mettre à jour la colonne Numero_Compte dans la Grid:
-        If MicrosoftFlexGrid.Cols > 1 Then
+        If MicrosoftFlexGrid.Rows > 1 Then
             MicrosoftFlexGrid.Row = 0
             Dim Terminer As Boolean
             Dim j As Integer

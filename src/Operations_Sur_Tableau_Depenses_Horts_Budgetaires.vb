@@ -697,7 +697,7 @@ Module Operations_Sur_Tableau_Depenses_Horts_Budgetaires
     Public Function Recette_Hort_Budget_Depense(ByVal ID_RecetteHortBudget As String) As Double
         Dim Requette As String 'Pour stocker la requette SQL
         Requette = ""
-        Requette = "Select Sum(MontantDepense) as TotalDepense From Depenses_Horts_Budgetaires Where ID_Recette =''"
+        Requette = "Select Sum(MontantDepense) as TotalDepense From Depenses_Horts_Budgetaires Where ID_Recette Like '" & Replace(ID_RecetteHortBudget, "'", "''") & "'"
         Call Ouvrir_Tableau_Depenses_Horts_Budgetaires_Filtrer(Requette)
         If IsDBNull(RecordsetDepensesHortsBudgetairesFiltrer.Fields("TotalDepense").Value) Then
             Recette_Hort_Budget_Depense = 0

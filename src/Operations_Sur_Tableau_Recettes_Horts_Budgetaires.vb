@@ -118,6 +118,7 @@ Module Operations_Sur_Tableau_Recettes_Horts_Budgetaires
         If RecordsetRecettesHortsBudgetairesFiltrer.EOF Then
             MicrosoftFlexGrid.Rows = 1
         Else
+            MicrosoftFlexGrid.Rows = 1
             While Not (RecordsetRecettesHortsBudgetairesFiltrer.EOF)
 
                 ' A row is listed only while the value Recette_Hort_Budget_Depense returns for its

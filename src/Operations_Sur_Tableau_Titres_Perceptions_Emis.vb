@@ -104,6 +104,7 @@ Module Operations_Sur_Tableau_Titres_Perceptions_Emis
             MicrosoftFlexGrid.Rows = 1
         Else
             Annuler = False
+            MicrosoftFlexGrid.Rows = 1
             While Not RecordsetTitresPerceptionsEmisFiltrer.EOF
                 Select Case AfficherTous
                     Case True
@@ -147,6 +148,7 @@ Module Operations_Sur_Tableau_Titres_Perceptions_Emis
                 RecordsetTitresPerceptionsEmisFiltrer.MoveNext()
             End While
         End If
+        TitresPerceptionsEmisEtablissementChargre.Instanses = Enregistrement
         '-------------------------------------------------------------------------------------
         ' Fermer la Connection.
         '-------------------------------------------------------------------------------------
