@@ -8,8 +8,7 @@ Public Class Demarrage
                               F.Dispose()
                           End Sub)
                      Puis(AddressOf Fermer_Le_Programme)
-                     Fenetres.FenetreGestionBudgetEtablissementsPublics.Show()
-                     Application.DoEvents()
+                     Demarrer()
                  End Sub)
         Assert.Equal("FenetreAjouterModifierUnUtilisateur:Ajouter un utilisateur", Vue)
     End Sub

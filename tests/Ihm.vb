@@ -25,18 +25,23 @@ Public Module Ihm
                                   Try
                                       IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Bases", "Service_Base_de_Donnees.Accdb"))
                                       Ouvrir_La_Connexion()
+                                      AddHandler Application.ThreadException, Sub(o, Ex) Messages.Add("Exception: " & Ex.Exception.ToString())
                                       Using Minuteur As New System.Windows.Forms.Timer With {.Interval = 100}
                                           AddHandler Minuteur.Tick, AddressOf Repondre
                                           Minuteur.Start()
                                           Corps()
                                       End Using
+                                      RemoveHandler Application.Idle, Suivi
+                                      For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                          F.Dispose()
+                                      Next
                                   Catch Ex As Exception
                                       Erreur = Ex
                                   End Try
                               End Sub)
         Fil.SetApartmentState(ApartmentState.STA)
         Fil.Start()
-        If Not Fil.Join(120000) Then Throw New TimeoutException(String.Join(" | ", Messages))
+        If Not Fil.Join(60000) Then Throw New TimeoutException(String.Join(" | ", Messages) & " / ouvertes: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(F) F.Name & If(F.Modal, "(modale)", ""))) & " / actions: " & Actions.Count)
         If Erreur IsNot Nothing Then Throw New Exception("Sur le fil de la fenetre: " & Erreur.ToString())
     End Sub
 
@@ -52,15 +57,72 @@ Public Module Ihm
         Connexion.Dispose()
     End Sub
 
+    ''' <summary>A session within the trial (year 2019), as the login and selection windows leave
+    ''' the main window: a user, a minister and an establishment, each "00001".</summary>
+    Friend Function Session() As FenetreGestionBudgetEtablissementsPublics
+        Ajouter_Un_Utilisateur(New Utilisateur With {.Nom = "Alami", .Prenom = "Said", .MotdePasse = "secret"})
+        Ajouter_Un_Minister(New Operations_Sur_Tableau_Ministers.Minister With {.Designation = "Education"})
+        Ajouter_Un_Etablissement(New Etablissement With {.Id_Minister = "00001", .Codification = "L01", .Etablissement = "Lycee Ibn Sina", .Adresse = "Rue 1", .CompteGeneral = "4001"})
+        Dim Principale = Fenetres.FenetreGestionBudgetEtablissementsPublics
+        Suivre(Principale)
+        Principale.EtiquetteId_Utilisateur.Text = "00001"
+        Principale.EtiquetteNomUtilisateur.Text = "Alami"
+        Selection_Un_Etablissement_Mixte("00001", Principale)
+        Selection_Un_Minister_Mixte("00001", Principale)
+        Principale.EtiquetteAnneGestion.Text = "2019"
+        Principale.Show()
+        Application.DoEvents()
+        Return Principale
+    End Function
+
+    ''' <summary>Starts the program as its start does: the default main window, shown.</summary>
+    Public Sub Demarrer()
+        Dim Principale = Fenetres.FenetreGestionBudgetEtablissementsPublics
+        Suivre(Principale)
+        Principale.Show()
+        Attendre()
+    End Sub
+
+    ' The start's own activation of the window on top when a modal window closes.
+    Private Suivi As EventHandler
+    Private Sub Suivre(Principale As Form)
+        Suivi = Gestion_Budget_Etablissements_Publics.My.MyApplication.Suivre_Les_Activations(Principale)
+    End Sub
+
+    ''' <summary>Lets the windows handle what is pending (activations, queued actions).</summary>
+    Public Sub Attendre()
+        For I As Integer = 1 To 200
+            Application.DoEvents()
+            ' DoEvents raises no Idle under Mono, as the program's own loops do.
+            If Suivi IsNot Nothing Then Suivi(Nothing, EventArgs.Empty)
+            If I > 10 AndAlso Actions.Count = 0 Then Return
+            Thread.Sleep(20)
+        Next
+    End Sub
+
+    ''' <summary>Clicks a button as a user would: its tab page is brought to the front first.</summary>
+    Public Sub Cliquer(Bouton As Button)
+        Dim Parent As Control = Bouton.Parent
+        While Parent IsNot Nothing
+            If TypeOf Parent Is TabPage Then CType(Parent.Parent, TabControl).SelectedTab = CType(Parent, TabPage)
+            Parent = Parent.Parent
+        End While
+        Bouton.PerformClick()
+    End Sub
+
     Private Sub Repondre(sender As Object, e As EventArgs)
+        If Suivi IsNot Nothing Then Suivi(Nothing, EventArgs.Empty)
         Dim Fenetre As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(F) F.Modal AndAlso F.Visible AndAlso Not Vues.Contains(F))
         If Fenetre Is Nothing Then Return
         Vues.Add(Fenetre)
         If Fenetre.GetType().Name = "MessageBoxForm" Then
             Messages.Add(CStr(Fenetre.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(Fenetre)))
-            Fenetre.Close()
+            Fenetre.DialogResult = DialogResult.OK
         ElseIf Actions.Count > 0 Then
-            Actions.Dequeue()(Fenetre)
+            ' Run from the window's message loop, not inside Tick: the timer does not tick again
+            ' while its own handler runs, and the action may open message boxes.
+            Dim Action = Actions.Dequeue()
+            Fenetre.BeginInvoke(Sub() Action(Fenetre))
         Else
             Messages.Add("Fenetre non attendue: " & Fenetre.Name)
             Fenetre.Dispose()

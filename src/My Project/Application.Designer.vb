@@ -13,6 +13,28 @@ Namespace My
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
             Me.MainForm = Global.Gestion_Budget_Etablissements_Publics.FenetreGestionBudgetEtablissementsPublics
+            Suivre_Les_Activations(Me.MainForm)
         End Sub
+
+        ' When a modal window closes, Windows activates the window under it again, and the windows'
+        ' Activated handlers move the session on (login, choice of establishment, refresh of the
+        ' grids and lists). Mono does not raise that activation, so the start raises it: when the
+        ' window on top has closed, the one now on top is activated.
+        Friend Shared Function Suivre_Les_Activations(Principale As Global.System.Windows.Forms.Form) As Global.System.EventHandler
+            Dim Dessus As Global.System.Windows.Forms.Form = Nothing
+            Dim Suivi As Global.System.EventHandler =
+                Sub(sender, e)
+                    Dim Actuel As Global.System.Windows.Forms.Form = Principale
+                    For Each Fenetre As Global.System.Windows.Forms.Form In Global.System.Windows.Forms.Application.OpenForms
+                        If Fenetre.Modal AndAlso Fenetre.Visible Then Actuel = Fenetre
+                    Next
+                    If Actuel.IsDisposed OrElse Not Actuel.Visible Then Return
+                    Dim Ferme As Boolean = Dessus IsNot Nothing AndAlso Dessus IsNot Actuel AndAlso (Dessus.IsDisposed OrElse Not Dessus.Visible)
+                    Dessus = Actuel
+                    If Ferme Then GetType(Global.System.Windows.Forms.Form).GetMethod("OnActivated", Global.System.Reflection.BindingFlags.Instance Or Global.System.Reflection.BindingFlags.NonPublic).Invoke(Actuel, {Global.System.EventArgs.Empty})
+                End Sub
+            AddHandler Global.System.Windows.Forms.Application.Idle, Suivi
+            Return Suivi
+        End Function
     End Class
 End Namespace
