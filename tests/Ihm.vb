@@ -25,24 +25,32 @@ Public Module Ihm
                                   Try
                                       IO.File.Delete(IO.Path.Combine(Application.StartupPath, "Bases", "Service_Base_de_Donnees.Accdb"))
                                       Ouvrir_La_Connexion()
-                                      AddHandler Application.ThreadException, Sub(o, Ex) Messages.Add("Exception: " & Ex.Exception.ToString())
+                                      AddHandler Application.ThreadException, AddressOf Exception_Du_Programme
                                       Using Minuteur As New System.Windows.Forms.Timer With {.Interval = 100}
                                           AddHandler Minuteur.Tick, AddressOf Repondre
                                           Minuteur.Start()
                                           Corps()
                                       End Using
-                                      RemoveHandler Application.Idle, Suivi
                                       For Each F As Form In Application.OpenForms.Cast(Of Form)().ToList()
                                           F.Dispose()
                                       Next
                                   Catch Ex As Exception
                                       Erreur = Ex
+                                  Finally
+                                      ' Both handlers are static: the next test must not inherit them.
+                                      RemoveHandler Application.ThreadException, AddressOf Exception_Du_Programme
+                                      RemoveHandler Application.Idle, Suivi
+                                      Suivi = Nothing
                                   End Try
                               End Sub)
         Fil.SetApartmentState(ApartmentState.STA)
         Fil.Start()
         If Not Fil.Join(60000) Then Throw New TimeoutException(String.Join(" | ", Messages) & " / ouvertes: " & String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(F) F.Name & If(F.Modal, "(modale)", ""))) & " / actions: " & Actions.Count)
         If Erreur IsNot Nothing Then Throw New Exception("Sur le fil de la fenetre: " & Erreur.ToString())
+    End Sub
+
+    Private Sub Exception_Du_Programme(sender As Object, e As ThreadExceptionEventArgs)
+        Messages.Add("Exception: " & e.Exception.ToString())
     End Sub
 
     ''' <summary>Queues what to do with the next modal window that is not a message box.</summary>
