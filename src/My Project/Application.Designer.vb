@@ -18,8 +18,9 @@ Namespace My
 
         ' When a modal window closes, Windows activates the window under it again, and the windows'
         ' Activated handlers move the session on (login, choice of establishment, refresh of the
-        ' grids and lists). Mono does not raise that activation, so the start raises it: when the
-        ' window on top has closed, the one now on top is activated.
+        ' grids and lists). Mono does not raise that activation, and a window that disposes itself
+        ' leaves the one under it disabled, so the start does both: when the window on top has
+        ' closed, the one now on top is enabled and activated.
         Friend Shared Function Suivre_Les_Activations(Principale As Global.System.Windows.Forms.Form) As Global.System.EventHandler
             Dim Dessus As Global.System.Windows.Forms.Form = Nothing
             Dim Suivi As Global.System.EventHandler =
@@ -31,6 +32,7 @@ Namespace My
                     If Actuel.IsDisposed OrElse Not Actuel.Visible Then Return
                     Dim Ferme As Boolean = Dessus IsNot Nothing AndAlso Dessus IsNot Actuel AndAlso (Dessus.IsDisposed OrElse Not Dessus.Visible)
                     Dessus = Actuel
+                    If Ferme Then Actuel.Enabled = True
                     If Ferme Then GetType(Global.System.Windows.Forms.Form).GetMethod("OnActivated", Global.System.Reflection.BindingFlags.Instance Or Global.System.Reflection.BindingFlags.NonPublic).Invoke(Actuel, {Global.System.EventArgs.Empty})
                 End Sub
             AddHandler Global.System.Windows.Forms.Application.Idle, Suivi
