@@ -118,6 +118,11 @@ Public Module Ihm
         Bouton.PerformClick()
     End Sub
 
+    ''' <summary>Clicks a row of a grid as a user would, on its first shown column.</summary>
+    Public Sub Cliquer_La_Ligne(Grille As AxMSFlexGridLib.AxMSFlexGrid, Ligne As Integer)
+        GetType(DataGridView).GetMethod("OnCellClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Grille.Controls(0), {New DataGridViewCellEventArgs(1, Ligne)})
+    End Sub
+
     Private Sub Repondre(sender As Object, e As EventArgs)
         If Suivi IsNot Nothing Then Suivi(Nothing, EventArgs.Empty)
         Dim Fenetre As Form = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(F) F.Modal AndAlso F.Visible AndAlso Not Vues.Contains(F))
