@@ -21,7 +21,7 @@ Public Class Budgets
                      Assert.Equal({"00001", "00002"}, {Principale.GridBudgets.TextMatrix(0, 0), Principale.GridBudgets.TextMatrix(1, 0)})
                      Assert.Equal(0, Principale.GridBudgets.ColWidth(0))
                      Assert.Equal("Budget: " & Chaine_Montant(150000), Principale.CahierGestionEtablissement.TabPages(1).Text)
-                     Assert.Contains("00001", Enumerable.Range(0, Principale.GridDetailsBudgets.Rows).Select(Function(L) Principale.GridDetailsBudgets.TextMatrix(L, 0)))
+                     Assert.Contains("00001", Colonne(Principale.GridDetailsBudgets, 0))
                  End Sub)
     End Sub
 

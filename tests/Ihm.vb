@@ -68,6 +68,20 @@ Public Module Ihm
     ''' <summary>A session within the trial (year 2019), as the login and selection windows leave
     ''' the main window: a user, a minister and an establishment, each "00001".</summary>
     Friend Function Session() As FenetreGestionBudgetEtablissementsPublics
+        Dim Principale = Session_De("2019")
+        Principale.Show()
+        Application.DoEvents()
+        Return Principale
+    End Function
+
+    ''' <summary>Behind the trial check: the same session for this year, its main window never
+    ''' shown, so that no activation applies the check; the test fills its grids as the refresh
+    ''' does.</summary>
+    Friend Function Derriere_Le_Controle() As FenetreGestionBudgetEtablissementsPublics
+        Return Session_De(CStr(Today.Year))
+    End Function
+
+    Private Function Session_De(Annee As String) As FenetreGestionBudgetEtablissementsPublics
         Ajouter_Un_Utilisateur(New Utilisateur With {.Nom = "Alami", .Prenom = "Said", .MotdePasse = "secret"})
         Ajouter_Un_Minister(New Operations_Sur_Tableau_Ministers.Minister With {.Designation = "Education"})
         Ajouter_Un_Etablissement(New Etablissement With {.Id_Minister = "00001", .Codification = "L01", .Etablissement = "Lycee Ibn Sina", .Adresse = "Rue 1", .CompteGeneral = "4001"})
@@ -77,10 +91,13 @@ Public Module Ihm
         Principale.EtiquetteNomUtilisateur.Text = "Alami"
         Selection_Un_Etablissement_Mixte("00001", Principale)
         Selection_Un_Minister_Mixte("00001", Principale)
-        Principale.EtiquetteAnneGestion.Text = "2019"
-        Principale.Show()
-        Application.DoEvents()
+        Principale.EtiquetteAnneGestion.Text = Annee
         Return Principale
+    End Function
+
+    ''' <summary>The texts of a grid's column, row 0 included.</summary>
+    Public Function Colonne(Grille As AxMSFlexGridLib.AxMSFlexGrid, Col As Integer) As List(Of String)
+        Return Enumerable.Range(0, Grille.Rows).Select(Function(L) Grille.TextMatrix(L, Col)).ToList()
     End Function
 
     ''' <summary>Starts the program as its start does: the default main window, shown.</summary>
@@ -115,7 +132,8 @@ Public Module Ihm
             If TypeOf Parent Is TabPage Then CType(Parent.Parent, TabControl).SelectedTab = CType(Parent, TabPage)
             Parent = Parent.Parent
         End While
-        Bouton.PerformClick()
+        ' A window never shown (behind the trial check) takes no PerformClick: its handler is raised.
+        If Bouton.FindForm().Visible Then Bouton.PerformClick() Else GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Bouton, {EventArgs.Empty})
     End Sub
 
     ''' <summary>Clicks a row of a grid as a user would, on its first shown column.</summary>
