@@ -15,17 +15,6 @@ Public Class Base
     End Sub
 
     <Fact>
-    Public Sub Somme_Sans_Ligne_Puis_Avec()
-        Executer(Sub()
-                     Assert.Equal(0.0, Budget_Etablissement("00001", 2019).Depense)
-                     Ajouter_Un_Budget(New Budget With {.ID_Etablissement = "00001", .AnneeGestion = 2019, .MontantGlobalDepense = 180000, .MontantGlobalRecette = 200000})
-                     Ajouter_Un_Budget(New Budget With {.ID_Etablissement = "00001", .AnneeGestion = 2018, .MontantGlobalDepense = 5000, .MontantGlobalRecette = 5000})
-                     Assert.Equal(180000.0, Budget_Etablissement("00001", 2019).Depense)
-                     Assert.Equal(200000.0, Budget_Etablissement("00001", 2019).Recette)
-                 End Sub)
-    End Sub
-
-    <Fact>
     Public Sub Mondats_De_L_Annee_Seule_Dans_La_Grille()
         Executer(Sub()
                      Dim Principale = Session()

@@ -27,7 +27,8 @@ Public Class Entree
                      Puis(Sub(F) F.Dispose())
                      Puis(Sub(F)
                               Dim C = CType(F, FenetreConnexionUtilisateur)
-                              C.ZoneTexteNom.Text = "Alami" : C.ZoneTextePrenom.Text = "Said"
+                              C.ZoneTexteNom.Text = "Alami" : C.ZoneTextePrenom.Text = "Said" : C.ZoneTexteMotdePasse.Text = ""
+                              C.BoutonEnregistrer.PerformClick()
                               C.ZoneTexteMotdePasse.Text = "faux"
                               C.BoutonEnregistrer.PerformClick()
                               C.ZoneTexteMotdePasse.Text = "secret"
@@ -38,7 +39,7 @@ Public Class Entree
                               Fermer_Le_Programme(F)
                           End Sub)
                      Demarrer()
-                     Assert.Equal({"Utilisateur invalide"}, Messages)
+                     Assert.Equal({"Taper le mot de passe", "Utilisateur invalide"}, Messages)
                  End Sub)
         Assert.Equal("FenetreSelectionnerUnEtablissement:Alami", Nom)
     End Sub
