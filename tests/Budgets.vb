@@ -5,7 +5,7 @@ Public Class Budgets
     End Sub
 
     ' A section, a chapter and an article of the session's minister, each "00001".
-    Private Shared Sub Nomenclature()
+    Friend Shared Sub Nomenclature()
         Ajouter_Une_Section(New Section With {.Codification = "1", .Section = "Fonctionnement", .ID_Minister = "00001"})
         Ajouter_Un_Chapitre(New Chapitre With {.Codification = "11", .Chapitre = "Personnel", .ID_Section = "00001", .ID_Minister = "00001"})
         Ajouter_Un_Article_Budgetaire(New ArticleBudgetaire With {.Codification = "111", .Article = "Salaires", .Type = "Normal", .ID_Chapitre = "00001", .ID_Section = "00001", .ID_Minister = "00001"})

@@ -6,10 +6,6 @@ Public Class Mondats
         Ajouter_Un_Mondat_Budgetaire(New MondatBudgetaire With {.ID_Etablissement = "00001", .Numero = 1, .DateMondat = Today, .MontantBrut = Montant})
     End Sub
 
-    Private Shared Sub Recouvrement(Montant As Double)
-        Ajouter_Un_Recouvrement(New Operations_Sur_Tableau_Recouvrements.Recouvrement With {.ID_Etablissement = "00001", .ID_TitrePerceptionEmis = "00001", .DateRecouvrement = Today, .Montant = Montant})
-    End Sub
-
     ' A mandate of 3 000 with a detail of 1 000 and a credited operation of 3 000, listed as the refresh does.
     Private Shared Function Mondat_Detaille() As FenetreGestionBudgetEtablissementsPublics
         Mondat(3000)
@@ -38,7 +34,7 @@ Public Class Mondats
     <Fact>
     Public Sub Nouveau_Mondat_Dans_L_Etat_Du_Compte()
         Executer(Sub()
-                     Recouvrement(5000)
+                     Titres.Recouvrement(5000, Today)
                      Dim Principale = Liste_Des_Mondats()
                      Puis(Sub(F)
                               Dim M = CType(F, FenetreAjouterModifierUnMondatBudgetaire)
@@ -58,7 +54,7 @@ Public Class Mondats
     Public Sub Modifier_Le_Mondat_Selectionne()
         Dim Charge As String = ""
         Executer(Sub()
-                     Recouvrement(5000) : Mondat(1000) : Mondat(2000)
+                     Titres.Recouvrement(5000, Today) : Mondat(1000) : Mondat(2000)
                      Dim Principale = Liste_Des_Mondats()
                      Puis(Sub(F)
                               Dim M = CType(F, FenetreAjouterModifierUnMondatBudgetaire)
@@ -93,9 +89,7 @@ Public Class Mondats
     Public Sub Details_D_Un_Mondat()
         Dim Reste As String = ""
         Executer(Sub()
-                     Ajouter_Une_Section(New Section With {.Codification = "1", .Section = "Fonctionnement", .ID_Minister = "00001"})
-                     Ajouter_Un_Chapitre(New Chapitre With {.Codification = "11", .Chapitre = "Personnel", .ID_Section = "00001", .ID_Minister = "00001"})
-                     Ajouter_Un_Article_Budgetaire(New ArticleBudgetaire With {.Codification = "111", .Article = "Salaires", .Type = "Normal", .ID_Chapitre = "00001", .ID_Section = "00001", .ID_Minister = "00001"})
+                     Budgets.Nomenclature()
                      Ajouter_Un_Detail_Budget(New DetailBudget With {.ID_Budget = "00001", .ID_Article = "00001", .Montant = 10000, .Type = "Depense", .AnneGestion = Annee, .ID_Etablissement = "00001"})
                      Mondat(3000)
                      Dim Principale = Liste_Des_Mondats()

@@ -9,7 +9,7 @@ Public Class Titres
         Ajouter_Un_Titre_Perception_Emis(New TitrePerceptionEmis With {.ID_Etablissement = "00001", .ID_ChapitreRecette = Chapitre, .Numero = 1, .dateTitre = Le, .i = Libelle, .Montant = Montant})
     End Sub
 
-    Private Shared Sub Recouvrement(Montant As Double, Le As Date)
+    Friend Shared Sub Recouvrement(Montant As Double, Le As Date)
         Ajouter_Un_Recouvrement(New Operations_Sur_Tableau_Recouvrements.Recouvrement With {.ID_Etablissement = "00001", .ID_TitrePerceptionEmis = "00001", .DateRecouvrement = Le, .Montant = Montant})
     End Sub
 

@@ -32,8 +32,10 @@ Namespace My
                     If Actuel.IsDisposed OrElse Not Actuel.Visible Then Return
                     Dim Ferme As Boolean = Dessus IsNot Nothing AndAlso Dessus IsNot Actuel AndAlso (Dessus.IsDisposed OrElse Not Dessus.Visible)
                     Dessus = Actuel
-                    If Ferme Then Actuel.Enabled = True
-                    If Ferme Then GetType(Global.System.Windows.Forms.Form).GetMethod("OnActivated", Global.System.Reflection.BindingFlags.Instance Or Global.System.Reflection.BindingFlags.NonPublic).Invoke(Actuel, {Global.System.EventArgs.Empty})
+                    If Ferme Then
+                        Actuel.Enabled = True
+                        GetType(Global.System.Windows.Forms.Form).GetMethod("OnActivated", Global.System.Reflection.BindingFlags.Instance Or Global.System.Reflection.BindingFlags.NonPublic).Invoke(Actuel, {Global.System.EventArgs.Empty})
+                    End If
                 End Sub
             AddHandler Global.System.Windows.Forms.Application.Idle, Suivi
             Return Suivi
