@@ -233,8 +233,8 @@ Public Class FenetreAjouterModifierUnBudget
 
             ' CDbl raises an error on text it cannot convert, while Val returns 0 for an empty
             ' hidden label. With an empty label, "1500" gives 1500 - 0 = 1500.
-            Budget_Ajouter_Modifier.MontantGlobalRecette = CDbl(ZoneTexteMontantGlobalRecette.Text) - Val(EtiquetteMontantGlobalDepense.Text)
-            Budget_Ajouter_Modifier.MontantGlobalDepense = CDbl(ZoneTexteMontantGlobalDepense.Text) - Val(EtiquetteMontantGlobalRecette.Text)
+            Budget_Ajouter_Modifier.MontantGlobalRecette = CDbl(ZoneTexteMontantGlobalRecette.Text) - Val(EtiquetteMontantGlobalRecette.Text)
+            Budget_Ajouter_Modifier.MontantGlobalDepense = CDbl(ZoneTexteMontantGlobalDepense.Text) - Val(EtiquetteMontantGlobalDepense.Text)
             Budget_Ajouter_Modifier.AnneeGestion = ZoneTexteAnneeGestion.Text
             Budget_Ajouter_Modifier.ID_Etablissement = EtiquetteID_Etablissement.Text
             Budget_Ajouter_Modifier.Identification = EtiquetteIdentification.Text

@@ -28,6 +28,8 @@ Public Class Budgets
     <Fact>
     Public Sub Nouveau_Budget_Enregistre_Et_Liste()
         Executer(Sub()
+                     ' The amounts typed are the year's totals: the new budget takes what the year's budgets lack of each.
+                     Ajouter_Un_Budget(New Operations_Sur_Tableau_Budgets.Budget With {.ID_Etablissement = "00001", .AnneeGestion = 2019, .MontantGlobalDepense = 100000, .MontantGlobalRecette = 120000})
                      Dim Principale = Session()
                      Puis(Sub(F)
                               Dim B = CType(F, FenetreAjouterModifierUnBudget)
@@ -40,7 +42,7 @@ Public Class Budgets
                      Cliquer(Principale.BoutonAjouterBudget)
                      Attendre()
                      Assert.Equal({"Taper le montant des recettes"}, Messages)
-                     Assert.Equal(200000.0, Budget_Etablissement("00001", 2019).Recette)
+                     Assert.Equal({180000.0, 200000.0}, {Budget_Etablissement("00001", 2019).Depense, Budget_Etablissement("00001", 2019).Recette})
                      Assert.Equal("00001", Principale.GridBudgets.TextMatrix(0, 0))
                  End Sub)
     End Sub
