@@ -411,10 +411,10 @@ Public Class FenetreAjouterModifierUnTitreAnnulation
         Dim Donner_DateTitre As Boolean
         Dim ValeurTexteDateTitre_Juste As Boolean
         Dim MessageDerreure_DateTitre As String = "taper la date du titre"
-        ' The title's existing date label is held to the same window of 90 days around today as
-        ' the typed date, so an older title cannot be saved from this window.
+        ' The title's existing date label must be a valid date no later than 90 days after today,
+        ' with no lower limit, so an older title can still be cancelled from this window.
         Dim Max90jours_DateTitre_Juste As Date = DateAdd(DateInterval.Day, 90, Date.Today)
-        Dim Min90jours_DateTitre_Juste As Date = DateAdd(DateInterval.Day, -90, Date.Today)
+        Dim Min90jours_DateTitre_Juste As Date = Date.MinValue
         MessageDerreure_DateTitre = MessageDerreure_DateTitre & Texte_date(EtiquettedateTitre.Text, Max90jours_DateTitre_Juste, Min90jours_DateTitre_Juste, True, True).Message
         ValeurTexteDateTitre_Juste = Texte_date(EtiquettedateTitre.Text, Max90jours_DateTitre_Juste, Min90jours_DateTitre_Juste, True, True).Juste
         If ValeurTexteDateTitre_Juste = False Then

@@ -13,9 +13,9 @@ Public Class Titres
         Ajouter_Un_Recouvrement(New Operations_Sur_Tableau_Recouvrements.Recouvrement With {.ID_Etablissement = "00001", .ID_TitrePerceptionEmis = "00001", .DateRecouvrement = Le, .Montant = Montant})
     End Sub
 
-    ' A title "Loyer" of 10 000 of this day, listed as the refresh does.
-    Private Shared Function Titre_Liste(Optional Recouvre As Double = 0) As FenetreGestionBudgetEtablissementsPublics
-        Chapitre_Recette("Droits") : Titre("00001", "Loyer", 10000, Today)
+    ' A title "Loyer" of 10 000 issued Age days ago, listed as the refresh does.
+    Private Shared Function Titre_Liste(Optional Recouvre As Double = 0, Optional Age As Integer = 0) As FenetreGestionBudgetEtablissementsPublics
+        Chapitre_Recette("Droits") : Titre("00001", "Loyer", 10000, Today.AddDays(-Age))
         If Recouvre > 0 Then Recouvrement(Recouvre, Today)
         Dim Principale = Derriere_Le_Controle()
         Afficher_Titres_Perceptions_Emis("00001", Principale.GridTitresPerceptionsEmis, Principale.CahierGestionEtablissement)
@@ -127,7 +127,7 @@ Public Class Titres
     <Fact>
     Public Sub Titre_De_Reduction_Au_Dela_Du_Reste()
         Executer(Sub()
-                     Dim Principale = Titre_Liste(8000)
+                     Dim Principale = Titre_Liste(8000, 100)
                      Puis(Sub(F)
                               Dim A = CType(F, FenetreAjouterModifierUnTitreAnnulation)
                               A.ZoneTexteNumero.Text = "1" : A.ZoneTexteDateTitre.Text = Today.ToString("dd/MM/yyyy")
