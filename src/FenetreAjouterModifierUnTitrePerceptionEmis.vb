@@ -659,9 +659,6 @@ Public Class FenetreAjouterModifierUnTitrePerceptionEmis
     Private Sub ListeZoneTexteChapitresRecettes_TextChanged(sender As System.Object, e As System.EventArgs) Handles ListeZoneTexteChapitresRecettes.TextChanged
         Dim RequeteSql As String
 
-        ' The window caption is set to the selected index, for example "-1" while the typed text
-        ' matches no item.
-        Me.Text = ListeZoneTexteChapitresRecettes.SelectedIndex
         ' A real selection is left to SelectedIndexChanged. Only free typing refilters the lists.
         If ListeZoneTexteChapitresRecettes.SelectedIndex >= 0 Then
         Else
