@@ -120,7 +120,7 @@ Public Class FenetreAjouterModifierUneDepenseHortBudgetaire
 
 
     Private Sub ZoneTexteDateSizer_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ZoneTexteDateSizer.KeyDown
-        Call Deplacer_Curseur(ListeZoneTexteID_Rubriques, ZoneTexteMontantDepense, e.KeyCode)
+        Call Deplacer_Curseur(ListeZoneTexteRecettes, ZoneTexteMontantDepense, e.KeyCode)
     End Sub
 
 
