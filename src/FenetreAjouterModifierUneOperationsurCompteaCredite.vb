@@ -93,7 +93,7 @@ Public Class FenetreAjouterModifierUneOperationsurCompteaCredite
     End Sub
 
     Private Sub ZoneTexteMontant_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ZoneTexteMontant.KeyDown
-        Call Deplacer_Curseur(ListeZoneTexteID_ComptesaCredites, BoutonEnregistrer, e.KeyCode)
+        Call Deplacer_Curseur(ListeZoneTexteComptesaCredites, BoutonEnregistrer, e.KeyCode)
 
     End Sub
 
@@ -487,8 +487,8 @@ Public Class FenetreAjouterModifierUneOperationsurCompteaCredite
                 Case messaageutilisateur_erreurMontant : ZoneTexteMontant.Focus()
                 ' Both list checks use the same message text, so a failure of either list is
                 ' caught by this first matching case.
-                Case messaageutilisateur_erreurListeZoneTexteID_ComptesaCredites : ListeZoneTexteID_ComptesaCredites.Focus()
                 Case messaageutilisateur_erreurListeZoneTexteComptesaCredites : ListeZoneTexteComptesaCredites.Focus()
+                Case messaageutilisateur_erreurListeZoneTexteID_ComptesaCredites : ListeZoneTexteID_ComptesaCredites.Focus()
             End Select
             MsgBox(RetourString)
         Else
