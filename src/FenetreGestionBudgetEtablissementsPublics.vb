@@ -371,11 +371,11 @@ Partial Public Class FenetreGestionBudgetEtablissementsPublics
 
             Selection_Un_Etablissement_Mixte(EtiquetteID_Etablissement.Text, FenetreAjouterModifierUnMondatBudgetaire)
 
-            ' The Ancien_ terms are not included here. Instead the edited mandate's gross amount
-            ' is added back, e.g. 500 − 200 + 80 = 380. That amount comes from the text box filled
+            ' The Ancien_ terms are included as on the add path, and the edited mandate's gross amount
+            ' is added back, e.g. 500 − 200 + 100 − 50 + 80 = 430. That amount comes from the text box filled
             ' by the loader above, so this line must follow it. Because one operand is a Double, +
             ' adds numerically, and the text must parse as a number.
-            FenetreAjouterModifierUnMondatBudgetaire.EtiquetteEtatCompte.Text = Chaine_Montant(CStr(Recouvrement_Etablissement(EtiquetteID_Etablissement.Text, CInt(EtiquetteAnneGestion.Text)) - Mondats_Etablissement(EtiquetteID_Etablissement.Text, CInt(EtiquetteAnneGestion.Text)) + FenetreAjouterModifierUnMondatBudgetaire.ZoneTexteMontantBrut.Text))
+            FenetreAjouterModifierUnMondatBudgetaire.EtiquetteEtatCompte.Text = Chaine_Montant(CStr(Recouvrement_Etablissement(EtiquetteID_Etablissement.Text, CInt(EtiquetteAnneGestion.Text)) - Mondats_Etablissement(EtiquetteID_Etablissement.Text, CInt(EtiquetteAnneGestion.Text)) + Ancien_Recouvrement_Etablissement(EtiquetteID_Etablissement.Text, CInt(EtiquetteAnneGestion.Text)) - Ancien_Mondats_Etablissement(EtiquetteID_Etablissement.Text, CInt(EtiquetteAnneGestion.Text)) + FenetreAjouterModifierUnMondatBudgetaire.ZoneTexteMontantBrut.Text))
 
             FenetreAjouterModifierUnMondatBudgetaire.ShowDialog()
 
