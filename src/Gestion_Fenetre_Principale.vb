@@ -14,10 +14,10 @@ Module Gestion_Fenetre_Principale
         EtiquetteReliquat.Text = RecouvrementGestion.Reliquat - MondatGestion.Reliquat
         EtiquetteRecette.Text = RecouvrementGestion.Gestion
         EtiquetteDepenses.Text = MondatGestion.Gestion
-        ' Val reads only the leading number of a string, so the balance is summed from the raw
+        ' CDbl reads the raw texts in the current culture, so the balance is summed from the raw
         ' texts. It must stay before the Chaine_Montant formatting below. Example: carry-over 300,
         ' receipts 1000, expenses 400 give 900.
-        EtiquetteSolde.Text = Val(EtiquetteReliquat.Text) + Val(EtiquetteRecette.Text) - Val(EtiquetteDepenses.Text)
+        EtiquetteSolde.Text = CDbl(EtiquetteReliquat.Text) + CDbl(EtiquetteRecette.Text) - CDbl(EtiquetteDepenses.Text)
 
 
         EtiquetteReliquat.Text = Chaine_Montant(EtiquetteReliquat.Text)
@@ -31,7 +31,7 @@ Module Gestion_Fenetre_Principale
         EtiquetteRecetteOHB.Text = GestionRecettesHortsBudgets.Gestion
         EtiquetteDepensesOHB.Text = GestionDepensesHortsBudgets.Gestion
         ' Same rule as the budget balance: computed before the OHB labels are formatted.
-        EtiquetteSoldeOHB.Text = Val(EtiquetteReliquatOHB.Text) + Val(EtiquetteRecetteOHB.Text) - Val(EtiquetteDepensesOHB.Text)
+        EtiquetteSoldeOHB.Text = CDbl(EtiquetteReliquatOHB.Text) + CDbl(EtiquetteRecetteOHB.Text) - CDbl(EtiquetteDepensesOHB.Text)
 
         EtiquetteReliquatOHB.Text = Chaine_Montant(EtiquetteReliquatOHB.Text)
         EtiquetteRecetteOHB.Text = Chaine_Montant(EtiquetteRecetteOHB.Text)

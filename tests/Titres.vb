@@ -25,7 +25,7 @@ Public Class Titres
     <Fact>
     Public Sub Onglets_Titres_Et_Recouvrements_Et_Etat_Recapitulatif()
         Executer(Sub()
-                     Chapitre_Recette("Droits") : Titre("00001", "Loyer", 10000, #3/1/2019#) : Recouvrement(4000, #4/1/2019#)
+                     Chapitre_Recette("Droits") : Titre("00001", "Loyer", 10000, #3/1/2019#) : Recouvrement(4000.5, #4/1/2019#) : Recouvrement(0.5, #4/1/2018#)
                      Dim Principale = Session()
                      Dim Ligne = Colonne(Principale.GridTitresPerceptionsEmis, 0).IndexOf("00001")
                      Assert.Equal("70.Droits", Principale.GridTitresPerceptionsEmis.TextMatrix(Ligne, 2))
@@ -33,8 +33,9 @@ Public Class Titres
                      Cliquer_La_Ligne(Principale.GridTitresPerceptionsEmis, Ligne)
                      Assert.Contains("00001", Colonne(Principale.GridRecouvrementsTitrePerceptionEmis, 0))
                      Assert.Contains("Loyer", Colonne(Principale.GridRecouvrements, 2))
-                     Assert.Equal("Recouvrement: " & Chaine_Montant(4000), Principale.CahierGestionEtablissement.TabPages(3).Text)
-                     Assert.Equal({Chaine_Montant(4000), Chaine_Montant(4000)}, {Principale.EtiquetteRecette.Text, Principale.EtiquetteSolde.Text})
+                     Assert.Equal("Recouvrement: " & Chaine_Montant(4001), Principale.CahierGestionEtablissement.TabPages(3).Text)
+                     ' The balance adds last year's 0,5 to this year's 4 000,5.
+                     Assert.Equal({Chaine_Montant(4000.5), Chaine_Montant(4001)}, {Principale.EtiquetteRecette.Text, Principale.EtiquetteSolde.Text})
                  End Sub)
     End Sub
 
