@@ -97,13 +97,13 @@ Module Modules_Substanse_Commune
         ' carries on with the next statement.
         On Error Resume Next
         Dim i As Integer, ValeurHauteur As Double, ValeurLargeur As Double
-        ' Division binds before subtraction, so with Hauteur 600 and HauteurInial 500 the factor
-        ' is 600 - 5 = 595. Each width, left, height and top is then multiplied by 1 + factor.
-        ValeurHauteur = Hauteur - HauteurInial / 100
-        ValeurLargeur = Largeur - LargeurInial / 100
+        ' The factor is the relative change, so with Hauteur 600 and HauteurInial 500 the factor
+        ' is 0.2. Each width, left, height and top is then multiplied by 1 + factor.
+        ValeurHauteur = (Hauteur - HauteurInial) / HauteurInial
+        ValeurLargeur = (Largeur - LargeurInial) / LargeurInial
         i = 0
         ' Redimension all controls
-        Do
+        Do While i < FenetreObject.Controls.Count
             ' Modifier la largeur de l'object
             FenetreObject.controls(i).width = Int(Math.Abs(FenetreObject.controls(i).width + (FenetreObject.controls(i).width * ValeurLargeur)))
             ' Modifier le Left de l'object
@@ -115,7 +115,7 @@ Module Modules_Substanse_Commune
             ' fraction.
             FenetreObject.controls(i).Top = Int(Math.Abs(FenetreObject.controls(i).Top + (FenetreObject.controls(i).Top * ValeurHauteur)))
             i = i + 1
-            Select Case i + 1
+            Select Case i
                 Case FenetreObject.Controls.Count
                     Exit Do
             End Select
@@ -281,8 +281,10 @@ Module Modules_Substanse_Commune
             v = Val(Texte)
             ' Val reads "." as the decimal point, while CInt rounds to the nearest Integer. A
             ' value outside the Integer range, such as "3000000000", passes IsNumeric and then
-            ' makes CInt raise OverflowException.
-            If v = CInt(Texte) Then
+            ' gives False before CInt is reached.
+            If v < Integer.MinValue OrElse v > Integer.MaxValue Then
+                Return False
+            ElseIf v = CInt(Texte) Then
                 Return True
             Else
                 Return False
