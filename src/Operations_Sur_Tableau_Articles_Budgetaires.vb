@@ -80,7 +80,7 @@ Module Operations_Sur_Tableau_Articles_Budgetaires
         If RecordsetArticlesBudgetairesFiltrer.EOF Then
             MicrosoftFlexGrid.Rows = 1
         Else
-            I = 0
+            I = 1
             Do While Not RecordsetArticlesBudgetairesFiltrer.EOF
                 MicrosoftFlexGrid.Rows = I + 1
                 ' Remplissage des colonnes
@@ -119,7 +119,7 @@ Module Operations_Sur_Tableau_Articles_Budgetaires
         Else
             I = 0
             Do While Not RecordsetUnArticleBudgetaire.EOF
-                MicrosoftFlexGrid.Rows = I + 1
+                MicrosoftFlexGrid.Rows = 7
                 ' Remplissage Des lignes
                 MicrosoftFlexGrid.TextMatrix(0, 1) = CStr(RecordsetUnArticleBudgetaire("Identification").Value)
                 MicrosoftFlexGrid.TextMatrix(1, 1) = CStr(RecordsetUnArticleBudgetaire("ID_Chapitre").Value)
