@@ -67,9 +67,10 @@ Module Operations_Sur_Tableau_Chapitres
         If RecordsetChapitresFiltrer.EOF Then
             MicrosoftFlexGrid.Rows = 1
         Else
+            i = 1
             While Not RecordsetChapitresFiltrer.EOF
-                ' The grid grows by one row per record starting at row 0, so it ends with exactly
-                ' one row per record. An empty result leaves a single row.
+                ' The grid grows by one row per record starting at row 1, below the header row, so
+                ' it ends with one row per record plus the header. An empty result leaves a single row.
                 MicrosoftFlexGrid.Rows = i + 1
                 MicrosoftFlexGrid.TextMatrix(i, 0) = RecordsetChapitresFiltrer.Fields("Identification").Value
                 MicrosoftFlexGrid.TextMatrix(i, 1) = RecordsetChapitresFiltrer.Fields("ID_Section").Value
@@ -96,7 +97,7 @@ Module Operations_Sur_Tableau_Chapitres
             MicrosoftFlexGrid.TextMatrix(4, 1) = ""
         Else
             While Not RecordsetUnChapitre.EOF
-                MicrosoftFlexGrid.Rows = i + 1
+                MicrosoftFlexGrid.Rows = 5
                 MicrosoftFlexGrid.TextMatrix(0, 1) = RecordsetUnChapitre.Fields("Identification").Value
                 MicrosoftFlexGrid.TextMatrix(1, 1) = RecordsetUnChapitre.Fields("ID_Section").Value
                 MicrosoftFlexGrid.TextMatrix(2, 1) = RecordsetUnChapitre.Fields("ID_Minister").Value
@@ -131,7 +132,7 @@ Module Operations_Sur_Tableau_Chapitres
         Dim sortie As Boolean
         Dim ChapitreRechercher As Boolean
         ChapitreRechercher = True
-        CellvideTrouver = False
+        CellvideTrouver = MicrosoftFlexGrid.Rows <= 1
         Dim i As Integer
         While Not CellvideTrouver
             ' i is incremented before the first read, so row 0 (the header) is never looked up.
@@ -146,7 +147,7 @@ Module Operations_Sur_Tableau_Chapitres
                 End If
             End If
             Select Case i
-                Case MicrosoftFlexGrid.Rows
+                Case MicrosoftFlexGrid.Rows - 1
                     CellvideTrouver = True
                 Case Else
                     CellvideTrouver = False
