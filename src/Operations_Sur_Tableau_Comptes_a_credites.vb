@@ -64,7 +64,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
     End Sub
     '
     Public Sub Afficher_Tableau_Comptes_a_credites_Filtrer(ByVal RequetteFilter As String, ByVal MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid)
-        Dim I As Integer
+        Dim I As Integer = 1
         '
         Ouvrir_Tableau_Comptes_a_credites_Filtrer(RequetteFilter)
         If RecordsetComptesacreditesFiltrer.EOF Then
@@ -72,7 +72,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
             MicrosoftFlexGrid.Rows = 1
         Else
             While Not RecordsetComptesacreditesFiltrer.EOF
-                ' The first record goes into row 0, and the grid grows by one row for each record
+                ' The first record goes into row 1 below the header, and the grid grows by one row for each record
                 ' read.
                 MicrosoftFlexGrid.Rows = I + 1
                 MicrosoftFlexGrid.TextMatrix(I, 0) = RecordsetComptesacreditesFiltrer.Fields("Identification").Value
@@ -98,7 +98,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
             MicrosoftFlexGrid.TextMatrix(3, 1) = ""
         Else
             While Not RecordsetUnCompteacredite.EOF
-                MicrosoftFlexGrid.Rows = I + 1
+                MicrosoftFlexGrid.Rows = 4
                 ' Rows 0 to 3 of column 1 are overwritten for each record, so with several matches
                 ' the last one stays on screen.
                 MicrosoftFlexGrid.TextMatrix(0, 1) = RecordsetUnCompteacredite.Fields("Identification").Value
@@ -136,7 +136,7 @@ Module Operations_Sur_Tableau_Comptes_a_credites
         ' Index is raised before its first use, so row 0 (the header) is never converted. Cells
         ' that are not a known Identification keep their text; the others are replaced by the
         ' Codification.
-        While StopLoop = 0
+        While StopLoop = 0 AndAlso Index < MicrosoftFlexGrid.Rows - 1
             Index = Index + 1
             Select Case Charger_Un_Compte_a_credite(MicrosoftFlexGrid.TextMatrix(Index, IndexColone))
                 Case False
