@@ -83,7 +83,7 @@ Module Operations_Sur_Tableau_Details_Budgets
 
     Public Sub Afficher_Tableau_Details_Budgets_Filtrer(ByVal RequetteFilter As String, ByVal MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid)
 
-        Dim N As Integer
+        Dim N As Integer = 1
 
         ' 7 right-aligns and vertically centres column 5, which holds the amounts.
         MicrosoftFlexGrid.set_ColAlignment(5, 7)
@@ -144,7 +144,7 @@ Module Operations_Sur_Tableau_Details_Budgets
         Else
             ' Every matching record writes to the same cells, so the last one read stays visible.
             Do While Not RecordsetUnDetailBudget.EOF
-                MicrosoftFlexGrid.Rows = I + 1
+                MicrosoftFlexGrid.Rows = 9
                 MicrosoftFlexGrid.set_TextMatrix(0, 1, RecordsetUnDetailBudget.Fields("Identification").Value)
                 MicrosoftFlexGrid.set_TextMatrix(1, 1, RecordsetUnDetailBudget.Fields("ID_Budget").Value)
                 MicrosoftFlexGrid.set_TextMatrix(2, 1, RecordsetUnDetailBudget.Fields("ID_Section").Value)
