@@ -153,7 +153,7 @@ Module Operations_Sur_Tableau_Details_Mondats_Budgetaires
         Dim ResultatChargement, ValeurComparaison As Boolean
         Dim Counter As Integer
         ValeurComparaison = True
-        Do
+        Do While Counter + 1 < MicrosoftFlexGrid.Rows
             Counter = Counter + 1
             Identificateur = MicrosoftFlexGrid.TextMatrix(Counter, IndexColone)
             ' This overwrites the shared DetailMondatBudgetaireCharger on every row.
@@ -439,7 +439,7 @@ Module Operations_Sur_Tableau_Details_Mondats_Budgetaires
         With RecordsetUnDetailMondatBudgetaire
             'Vérifier l’existance'
             If .EOF Then
-                FenetreSelectionner.EtiquetteID_ID_Article.Text = "."
+                FenetreSelectionner.EtiquetteIdentification.Text = "."
                 FenetreSelectionner.EtiquetteID_Article.Text = "."
                 FenetreSelectionner.EtiquetteID_Mondat.Text = "."
                 FenetreSelectionner.EtiquetteMontant.Text = "."
