@@ -81,15 +81,15 @@ Module Operations_Sur_Tableau_Etablissements
 
     ''' <summary>
     ''' An empty result leaves one row in the grid. Otherwise the grid grows by one row per record,
-    ''' and the first record goes into row 0.
+    ''' and the first record goes into row 1, below the header row.
     ''' </summary>
     Public Sub Afficher_Tableau_Etablissements_Filtrer(RequetteFilter As String, MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid)
-        Dim I As Byte
+        Dim I As Integer
         Ouvrir_Tableau_Etablissements_Filtrer(RequetteFilter)
         If RecordsetEtablissementsFiltrer.EOF = True Then
             MicrosoftFlexGrid.Rows = 1
         Else
-            I = 0
+            I = 1
             While RecordsetEtablissementsFiltrer.EOF = False            'Remplir le grid dans les differentes colonnes et lignes
                 MicrosoftFlexGrid.Rows = I + 1
                 MicrosoftFlexGrid.TextMatrix(I, 0) = RecordsetEtablissementsFiltrer.Fields("Identification").Value
@@ -157,14 +157,16 @@ Module Operations_Sur_Tableau_Etablissements
             ' Each cell is expected to hold an Identification and is replaced by that
             ' establishment's Id_Minister. Cells that match no row are left unchanged. Counting
             ' starts at row 1, so row 0 is not read.
-            Select Case Charger_Un_Etablissement(MicrosoftFlexGrid.TextMatrix(I, IndexColone))
-                Case False
-                    TerminerRegroupement = False
-                Case VraiStatue
-                    MicrosoftFlexGrid.TextMatrix(I, IndexColone) = EtablissementCharger.Id_Minister
-            End Select
+            If I < MicrosoftFlexGrid.Rows Then
+                Select Case Charger_Un_Etablissement(MicrosoftFlexGrid.TextMatrix(I, IndexColone))
+                    Case False
+                        TerminerRegroupement = False
+                    Case VraiStatue
+                        MicrosoftFlexGrid.TextMatrix(I, IndexColone) = EtablissementCharger.Id_Minister
+                End Select
+            End If
             Select Case I
-                Case MicrosoftFlexGrid.Rows
+                Case Is >= MicrosoftFlexGrid.Rows
                     TerminerRegroupement = True
                 Case Else
                     TerminerRegroupement = False
