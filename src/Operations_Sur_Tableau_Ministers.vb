@@ -334,9 +334,9 @@ Module Operations_Sur_Tableau_Ministers
         Dim LongeurPlusCourt As Integer
         Dim LongeurNomination As Integer
         Dim NominationCourt As String
-        ' The trailing % makes this a prefix search on Nomination, and every quote is doubled so
+        ' The trailing % makes this a prefix search on Minister, and every quote is doubled so
         ' an apostrophe in the typed text stays inside the literal.
-        RequetteSQl = "Select * From Ministers Where Nomination Like '" & Replace(TexteaChercher, "'", "''", 1, -1) & "%'"
+        RequetteSQl = "Select * From Ministers Where Minister Like '" & Replace(TexteaChercher, "'", "''", 1, -1) & "%'"
         Ouvrir_Tableau_Ministers_Filtrer(RequetteSQl)
         If RecordsetMinistersFiltrer.EOF Then
             Rechercher_Le_Minister_Court = False
@@ -344,7 +344,7 @@ Module Operations_Sur_Tableau_Ministers
             NominationCourt = ""
             With RecordsetMinistersFiltrer
                 While .EOF = False
-                    LongeurNomination = Len(.Fields("Nomination").Value)
+                    LongeurNomination = Len(.Fields("Minister").Value)
                     ' LongeurPlusCourt stays 0 until the first row is read, so the first row
                     ' always seeds the shortest length and its identification.
                     If Not LongeurPlusCourt > 0 Then
@@ -358,7 +358,7 @@ Module Operations_Sur_Tableau_Ministers
                         Case LongeurPlusCourt
                         Case Is < LongeurPlusCourt
                             NominationCourt = RecordsetMinistersFiltrer.Fields("Identification").Value
-                            LongeurPlusCourt = Len(.Fields("Nomination").Value)
+                            LongeurPlusCourt = Len(.Fields("Minister").Value)
                         Case Is > LongeurPlusCourt
                     End Select
                     .MoveNext()
