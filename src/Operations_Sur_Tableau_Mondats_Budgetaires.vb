@@ -66,11 +66,11 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
     End Sub
 
     ''' <summary>
-    ''' Lists the records returned by RequetteFilter, one per grid row starting at row 0. The grid
-    ''' ends with as many rows as records, or 1 row when there are none.
+    ''' Lists the records returned by RequetteFilter, one per grid row starting at row 1, below the
+    ''' header row. The grid ends with the header and one row per record, or 1 row when there are none.
     ''' </summary>
     Public Sub Afficher_Tableau_Mondats_Budgetaires_Filtrer(ByVal RequetteFilter As String, ByVal MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid)
-        Dim K_Section As Integer
+        Dim K_Section As Integer = 1
         Ouvrir_Tableau_Mondats_Budgetaires_Filtrer(RequetteFilter)
         If RecordsetMondatsBudgetairesFiltrer.EOF Then
             MicrosoftFlexGrid.Rows = 1
@@ -103,7 +103,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
         Else
             ' If several orders match, the last one read is the one left shown.
             While RecordsetUnMondatBudgetaire.EOF = False
-                MicrosoftFlexGrid.Rows = K_Section + 1
+                MicrosoftFlexGrid.Rows = 5
                 MicrosoftFlexGrid.TextMatrix(0, 1) = RecordsetUnMondatBudgetaire.Fields("Identification").Value
                 MicrosoftFlexGrid.TextMatrix(1, 1) = RecordsetUnMondatBudgetaire.Fields("ID_Etablissement").Value
                 MicrosoftFlexGrid.TextMatrix(2, 1) = RecordsetUnMondatBudgetaire.Fields("Numero").Value
@@ -141,7 +141,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
         Dim CompteurLigne As Integer
         Dim UnMondatBudgetaire As Boolean = True
         Dim Fin As Boolean
-        While Fin = False
+        While Fin = False AndAlso CompteurLigne < MicrosoftFlexGrid.Rows - 1
             ' Incremented before the first read, so row 0, the header row, is never looked up.
             CompteurLigne = CompteurLigne + 1
             Select Case Charger_Un_Mondat_Budgetaire(MicrosoftFlexGrid.TextMatrix(CompteurLigne, IndexColone))
@@ -230,7 +230,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
             ' "00000" marks that no order matches the typed text.
             Fenetre.EtiquetteID_Numero.Text = "00000"
         Else
-            Charger_Un_Mondat_Budgetaire(NumeroMondatBudgetaireCourt)
+            Charger_Un_Mondat_Budgetaire(Format(NumeroMondatBudgetaireCourt, "00000"))
             Fenetre.EtiquetteID_Numero.Text = MondatBudgetaireCharger.Identification
             Fenetre.EtiquetteID_Etablissement.Text = MondatBudgetaireCharger.ID_Etablissement
             Fenetre.ZoneTexteNumero.Text = MondatBudgetaireCharger.Numero
@@ -393,7 +393,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
             RecordsetUnMondatBudgetaire.Close()
             Selection_Un_Mondat_Budgetaire = False
         Else
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnMondatBudgetaire.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_Numero.Text = RecordsetUnMondatBudgetaire.Fields("Identification").Value
             FenetreSelectionner.EtiquetteID_Etablissement.Text = RecordsetUnMondatBudgetaire.Fields("ID_Etablissement").Value
             FenetreSelectionner.EtiquetteNumero.Text = RecordsetUnMondatBudgetaire.Fields("Numero").Value
             FenetreSelectionner.EtiquetteDateMondat.Text = RecordsetUnMondatBudgetaire.Fields("DateMondat").Value
@@ -534,7 +534,7 @@ Module Operations_Sur_Tableau_Mondats_Budgetaires
         ' Gestion runs from 1 January of the year of DateGestion up to DateGestion itself, both
         ' ends included. The date is written as yyyy/MM/dd so the literal between # signs is read
         ' in year, month, day order.
-        RequetteFilter = "Select SUM(MontantBrut) as TotalMondats From Mondats_Budgetaires Where ID_Etablissement Like '" + Replace(ID_Etablissement, "'", "''") + "' and DateMondat Between#" & Year(DateGestion) & "/01/01 #and#" + Format(DateGestion, "yyyy/MM/dd") + "#"
+        RequetteFilter = "Select SUM(MontantBrut) as TotalMondats From Mondats_Budgetaires Where ID_Etablissement Like '" + Replace(ID_Etablissement, "'", "''") + "' and DateMondat Between#" & Year(DateGestion) & "/01/01 #and#" + Format(DateGestion, "yyyy'/'MM'/'dd") + "#"
         Ouvrir_Tableau_Mondats_Budgetaires_Filtrer(RequetteFilter)
         MondatGestion.Gestion = 0
         If IsDBNull(RecordsetMondatsBudgetairesFiltrer.Fields("TotalMondats").Value) Then

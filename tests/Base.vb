@@ -21,10 +21,9 @@ Public Class Base
                      Ajouter_Un_Mondat_Budgetaire(New MondatBudgetaire With {.ID_Etablissement = "00001", .Numero = 7, .DateMondat = #12/31/2018#, .MontantBrut = 1000})
                      Ajouter_Un_Mondat_Budgetaire(New MondatBudgetaire With {.ID_Etablissement = "00001", .Numero = 8, .DateMondat = #1/1/2019#, .MontantBrut = 2500})
                      Afficher_Mondat_Dudgetaires("00001", Principale.GridMondats, Principale.CahierGestionEtablissement, 2019)
-                     ' This fill writes its first record into row 0.
-                     Assert.Equal(1, Principale.GridMondats.Rows)
-                     Assert.Equal("00002", Principale.GridMondats.TextMatrix(0, 0))
-                     Assert.Equal("8", Principale.GridMondats.TextMatrix(0, 2))
+                     Assert.Equal(2, Principale.GridMondats.Rows)
+                     Assert.Equal("00002", Principale.GridMondats.TextMatrix(1, 0))
+                     Assert.Equal("8", Principale.GridMondats.TextMatrix(1, 2))
                      Assert.Contains("2 500", Principale.CahierGestionEtablissement.TabPages(4).Text)
                  End Sub)
     End Sub

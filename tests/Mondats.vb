@@ -25,7 +25,7 @@ Public Class Mondats
         Executer(Sub()
                      Dim Principale = Mondat_Detaille()
                      Assert.Contains(Chaine_Montant(3000), Principale.CahierGestionEtablissement.TabPages(4).Text)
-                     Cliquer_La_Ligne(Principale.GridMondats, 0)
+                     Cliquer_La_Ligne(Principale.GridMondats, 1)
                      Assert.Contains("00001", Colonne(Principale.GridDetailsMondat, 0))
                      Assert.Contains("00001", Colonne(Principale.GridComptesCreditesMondat, 0))
                  End Sub)
@@ -62,7 +62,7 @@ Public Class Mondats
                               M.ZoneTexteMontantBrut.Text = "2500"
                               M.BoutonEnregistrer.PerformClick()
                           End Sub)
-                     Cliquer_La_Ligne(Principale.GridMondats, 1)
+                     Cliquer_La_Ligne(Principale.GridMondats, 2)
                      Cliquer(Principale.Button6)
                      Assert.Empty(Messages)
                      Assert.Equal(3500.0, Mondats_Etablissement("00001", Annee))
