@@ -73,9 +73,11 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
             ' An empty result leaves a single row.
             MicrosoftFlexGrid.Rows = 1
         Else
-            ' Records are written from row 0 on, and Rows is kept one past the last filled row:
-            ' three records fill rows 0 to 2 and leave Rows at 4.
+            ' Records are written from row 1 on, below the header row, and Rows ends one past the
+            ' last filled row: three records fill rows 1 to 3 and leave Rows at 4.
             Do While RecordsetOperationssurComptesaCreditesFiltrer.EOF = False
+                RowIndex = RowIndex + 1
+                MicrosoftFlexGrid.Rows = RowIndex + 1
                 With RecordsetOperationssurComptesaCreditesFiltrer
                     MicrosoftFlexGrid.TextMatrix(RowIndex, 0) = .Fields("Identification").Value
                     MicrosoftFlexGrid.TextMatrix(RowIndex, 1) = .Fields("ID_Etablissement").Value
@@ -85,8 +87,6 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
 
                     .MoveNext()
                 End With
-                RowIndex = RowIndex + 1
-                MicrosoftFlexGrid.Rows = RowIndex + 1
             Loop
         End If
 
@@ -118,7 +118,6 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
                     .MoveNext()
                 End With
                 RowIndex = RowIndex + 1
-                MicrosoftFlexGrid.Rows = RowIndex + 1
             Loop
         End If
 
@@ -145,7 +144,7 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
     End Sub
 
     Sub Replace_Identificateur_Operation_sur_Compte_a_Credite_Sur_Grid(ByVal MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid, ByVal IndexColone As Integer)
-        Dim FIN As Boolean = False,
+        Dim FIN As Boolean = MicrosoftFlexGrid.Rows <= 1,
             RowIndex As Integer, ResultatChargement As Boolean
         ResultatChargement = True
         While FIN = False
@@ -163,7 +162,7 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
                     MicrosoftFlexGrid.TextMatrix(RowIndex, IndexColone) = OperationsurCompteaCrediteCharger.ID_Etablissement
             End Select
             Select Case RowIndex
-                Case MicrosoftFlexGrid.Rows
+                Case Is >= MicrosoftFlexGrid.Rows - 1
                     FIN = True
                 Case Else
                     FIN = False
