@@ -165,7 +165,7 @@ Module Operations_Sur_Tableau_Precomptes_Mondats
         Else
             While RecordsetUnPrecompteMondat.EOF = False
                 ligne += 1
-                MicrosoftFlexGrid.Rows = ligne + 1 'une ligne est réserver comme entête du colonnes
+                MicrosoftFlexGrid.Rows = 7 'une ligne par champ, comme dans Redimonsionner_Grid_Proprieter_Tableau_Precomptes_Mondats
                 MicrosoftFlexGrid.TextMatrix(0, 1) = RecordsetUnPrecompteMondat.Fields("Identification").Value
                 MicrosoftFlexGrid.TextMatrix(1, 1) = RecordsetUnPrecompteMondat.Fields("ID_Etablissement").Value
                 MicrosoftFlexGrid.TextMatrix(2, 1) = RecordsetUnPrecompteMondat.Fields("ID_Mondat").Value
