@@ -187,7 +187,7 @@ Module Operations_Sur_Tableau_Recettes_Horts_Budgetaires
 
                 NombreDeLigne = NombreDeLigne + 1
                 MicrosoftFlexGrid.Rows =
-                                   NombreDeLigne + 1
+                                   7
                 MicrosoftFlexGrid.TextMatrix(0, 1) =
                                    RecordsetUneRecetteHortBudgetaire.Fields("Identification").Value
                 MicrosoftFlexGrid.TextMatrix(1, 1) =
@@ -202,7 +202,7 @@ Module Operations_Sur_Tableau_Recettes_Horts_Budgetaires
                                    RecordsetUneRecetteHortBudgetaire.Fields("DateSizer").Value
                 MicrosoftFlexGrid.TextMatrix(6, 1) =
                                    Chaine_Montant(RecordsetUneRecetteHortBudgetaire.Fields("Montant").Value)
-                MicrosoftFlexGrid.ColAlignment(6) = 7
+                MicrosoftFlexGrid.ColAlignment(1) = 7
 
                 RecordsetUneRecetteHortBudgetaire.MoveNext()
 
@@ -271,7 +271,7 @@ Module Operations_Sur_Tableau_Recettes_Horts_Budgetaires
 
         Const Vrai As Boolean = True
 
-        While CondVraiFaux = False
+        While CondVraiFaux = False AndAlso Index_Boucle < MicrosoftFlexGrid.Rows - 1
 
             Index_Boucle = Index_Boucle + 1
 
