@@ -83,6 +83,7 @@ Module Operations_Sur_Tableau_Recouvrements
         ' Col is fixed before the loop so that setting Row and CellAlignment on each pass
         ' right-aligns the Montant cell of that row.
         MicrosoftFlexGrid.Col = 4
+        Ligne = 1
 
         Call Ouvrir_Tableau_Recouvrements_Filtrer(RequetteFilter)
         With RecordsetRecouvrementsFiltrer
@@ -136,6 +137,7 @@ Module Operations_Sur_Tableau_Recouvrements
         RequetteFilter = "Select * From Recouvrements Where ID_TitrePerceptionEmis Like '" & Replace(ID_TitrePerceptionEmis, "'", "''") & "'"
         ' Column 5 holds Montant in this layout, so the right alignment below applies to it.
         MicrosoftFlexGrid.Col = 5
+        Ligne = 1
 
         Call Ouvrir_Tableau_Recouvrements_Filtrer(RequetteFilter)
         With RecordsetRecouvrementsFiltrer
@@ -225,7 +227,7 @@ Module Operations_Sur_Tableau_Recouvrements
                 MicrosoftFlexGrid.set_TextMatrix(4, 1, "")
             Else
                 Do While Not (.EOF)
-                    MicrosoftFlexGrid.Rows = Ligne + 1
+                    MicrosoftFlexGrid.Rows = 5
                     MicrosoftFlexGrid.set_TextMatrix(0, 1, .Fields("Identification").Value)
                     MicrosoftFlexGrid.set_TextMatrix(1, 1, .Fields("ID_Etablissement").Value)
                     MicrosoftFlexGrid.set_TextMatrix(2, 1, .Fields("ID_TitrePerceptionEmis").Value)
@@ -339,7 +341,7 @@ Module Operations_Sur_Tableau_Recouvrements
                     ' in the other; Synchroniser_Listes_Zone_de_Texte_Recouvrements relies on
                     ' this.
                     Call ListeZoneTexteID_Champs.Items.Add(.Fields("Identification").Value)
-                    Call ListeZoneTexteChamps.Items.Add(.Fields("TitrePerceptionEmis").Value)
+                    Call ListeZoneTexteChamps.Items.Add(.Fields("ID_TitrePerceptionEmis").Value)
                     NumeroDeLigne = NumeroDeLigne + 1
                     .MoveNext()
                 Loop
@@ -568,7 +570,7 @@ Module Operations_Sur_Tableau_Recouvrements
         Dim IDentificateurCourt As String
 
         ' The trailing % turns this into a prefix search: "12" matches "12", "123" and "12A".
-        SQL = "Select * From Recouvrements Where TitrePerceptionEmis Like '" & Replace(TexteaChercher, "'", "''") & "%'"
+        SQL = "Select * From Recouvrements Where ID_TitrePerceptionEmis Like '" & Replace(TexteaChercher, "'", "''") & "%'"
 
         Call Ouvrir_Tableau_Recouvrements_Filtrer(SQL)
         With RecordsetRecouvrementsFiltrer
@@ -584,16 +586,16 @@ Module Operations_Sur_Tableau_Recouvrements
                         Case Is > 0
 
                         Case Else
-                            Longueur = Len(.Fields("TitrePerceptionEmis").Value)
+                            Longueur = Len(.Fields("ID_TitrePerceptionEmis").Value)
                             IDentificateurCourt = .Fields("Identification").Value
                     End Select
 
-                    Select Case Len(.Fields("TitrePerceptionEmis").Value)
+                    Select Case Len(.Fields("ID_TitrePerceptionEmis").Value)
                         Case Is = Longueur
 
                         Case Is < Longueur
                             IDentificateurCourt = .Fields("Identification").Value
-                            Longueur = Len(.Fields("TitrePerceptionEmis").Value)
+                            Longueur = Len(.Fields("ID_TitrePerceptionEmis").Value)
 
                         Case Is > Longueur
 
@@ -701,7 +703,7 @@ Module Operations_Sur_Tableau_Recouvrements
 
         ' Between includes both ends. The year-first yyyy/MM/dd form keeps day and month from
         ' being swapped when the date literal is read.
-        SQL = "Select SUM(Montant) as TotalRecouvrement From Recouvrements Where ID_Etablissement Like '" & Replace(ID_Etablissement, "'", "''") & "' and DateRecouvrement Between #" & Year(DateGestion) & "/01/01 # and #" & Format(DateGestion, "yyyy/MM/dd") & "#"
+        SQL = "Select SUM(Montant) as TotalRecouvrement From Recouvrements Where ID_Etablissement Like '" & Replace(ID_Etablissement, "'", "''") & "' and DateRecouvrement Between #" & Year(DateGestion) & "/01/01 # and #" & Format(DateGestion, "yyyy'/'MM'/'dd") & "#"
         Call Ouvrir_Tableau_Recouvrements_Filtrer(SQL)
         If IsDBNull(RecordsetRecouvrementsFiltrer.Fields("TotalRecouvrement").Value) Then
             RecouvrementGestion.Gestion = 0
