@@ -81,15 +81,15 @@ Module Operations_Sur_Tableau_Sections
 
         Ouvrir_Tableau_Sections_Filtrer(RequetteFilter)
 
-        Dim i As Integer
+        Dim i As Integer = 1
 
         ' With no match the grid is cut to one row, so earlier results do not stay visible.
         If RecordsetSectionsFiltrer.EOF = True Then
             MicrosoftFlexGrid.Rows = 1
         Else
             While RecordsetSectionsFiltrer.EOF = False
-                ' The row count grows by one per record, so the grid ends with exactly as many
-                ' rows as records read.
+                ' The row count grows by one per record, so the grid ends with the header row
+                ' plus one row per record read.
                 MicrosoftFlexGrid.Rows = i + 1
                 MicrosoftFlexGrid.set_TextMatrix(i, 0, RecordsetSectionsFiltrer.Fields("Identification").Value)
                 MicrosoftFlexGrid.set_TextMatrix(i, 1, RecordsetSectionsFiltrer.Fields("Codification").Value)
@@ -116,7 +116,7 @@ Module Operations_Sur_Tableau_Sections
             MicrosoftFlexGrid.set_TextMatrix(3, 1, "")
         Else
             While RecordsetUneSection.EOF = False
-                MicrosoftFlexGrid.Rows = i + 1
+                MicrosoftFlexGrid.Rows = 4
                 MicrosoftFlexGrid.set_TextMatrix(0, 1, RecordsetUneSection.Fields("Identification").Value)
                 MicrosoftFlexGrid.set_TextMatrix(1, 1, RecordsetUneSection.Fields("Codification").Value)
                 MicrosoftFlexGrid.set_TextMatrix(2, 1, RecordsetUneSection.Fields("Section").Value)
@@ -156,7 +156,7 @@ Module Operations_Sur_Tableau_Sections
         'initialisation
         ChargerSection = True
         ' i is incremented before use, so row 0 (the header) is never looked up. The loop stops
-        ' once i equals Rows.
+        ' once i equals the last row, Rows - 1.
         While FinBoucle = False
             i = i + 1
             'charger le nom de section à partir de l'identificateur
@@ -175,7 +175,7 @@ Module Operations_Sur_Tableau_Sections
             'fin de boucle: si on arrive en bas de page ou n'importe où
             Select Case i
                 'la fin de boucle quand on arrive en bas de page
-                Case MicrosoftFlexGrid.Rows
+                Case MicrosoftFlexGrid.Rows - 1
                     FinBoucle = True
 
                 Case Else
@@ -200,7 +200,7 @@ Module Operations_Sur_Tableau_Sections
         MicrosoftFlexGrid.set_TextMatrix(3, 0, "ID_Minister:")
 
         'dimension des colonnes
-        MicrosoftFlexGrid.set_ColWidth(1, CInt(MicrosoftFlexGrid.Width * 20 / 100 * 14.6))
+        MicrosoftFlexGrid.set_ColWidth(0, CInt(MicrosoftFlexGrid.Width * 20 / 100 * 14.6))
         MicrosoftFlexGrid.set_ColWidth(1, CInt(MicrosoftFlexGrid.Width * 80 / 100 * 14.6))
     End Sub
 
@@ -469,7 +469,7 @@ Module Operations_Sur_Tableau_Sections
             Selection_Une_Section = False
         Else
 
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUneSection.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_Section.Text = RecordsetUneSection.Fields("Identification").Value
             FenetreSelectionner.EtiquetteCodification.Text = RecordsetUneSection.Fields("Codification").Value
             FenetreSelectionner.EtiquetteSection.Text = RecordsetUneSection.Fields("Section").Value
             FenetreSelectionner.EtiquetteID_Minister.Text = RecordsetUneSection.Fields("ID_Minister").Value
