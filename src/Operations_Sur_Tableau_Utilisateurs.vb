@@ -53,6 +53,7 @@ Module Operations_Sur_Tableau_Utilisateurs
         Dim i As Integer
         If RecordsetUtilisateursFiltrer.EOF Then
             MicrosoftFlexGrid.Rows = 1
+            RecordsetUtilisateursFiltrer.Close()
             Exit Sub
         End If
         Do While Not RecordsetUtilisateursFiltrer.EOF
@@ -74,6 +75,7 @@ Module Operations_Sur_Tableau_Utilisateurs
             MicrosoftFlexGrid.TextMatrix(1, 1) = ""
             MicrosoftFlexGrid.TextMatrix(2, 1) = ""
             MicrosoftFlexGrid.TextMatrix(3, 1) = ""
+            RecordsetUnUtilisateur.Close()
             Exit Sub
         End If
         Do While Not RecordsetUnUtilisateur.EOF
@@ -81,7 +83,7 @@ Module Operations_Sur_Tableau_Utilisateurs
             MicrosoftFlexGrid.TextMatrix(1, 1) = RecordsetUnUtilisateur.Fields("Nom").Value
             MicrosoftFlexGrid.TextMatrix(2, 1) = RecordsetUnUtilisateur.Fields("Prenom").Value
             MicrosoftFlexGrid.TextMatrix(3, 1) = RecordsetUnUtilisateur.Fields("MotdePasse").Value
-            MicrosoftFlexGrid.Rows = i + 1
+            MicrosoftFlexGrid.Rows = 4
             RecordsetUnUtilisateur.MoveNext()
             i = i + 1
         Loop
@@ -105,7 +107,7 @@ Module Operations_Sur_Tableau_Utilisateurs
         Const N_A_PAS_TROUVER As Boolean = False
         Dim L_Element_Trouver As Boolean
         Dim i As Integer
-        Do Until L_Element_Trouver = True
+        Do Until L_Element_Trouver = True Or i >= MicrosoftFlexGrid.Rows - 1
             i = i + 1
             Select Case Charger_Un_Utilisateur(MicrosoftFlexGrid.TextMatrix(i, IndexColone))
                 Case N_A_PAS_TROUVER
@@ -228,7 +230,7 @@ Module Operations_Sur_Tableau_Utilisateurs
     End Function
     Function Connecter_Un_Utilisateur(ByVal Nom As String, ByVal Prenom As String, ByVal MotdePasse As String) As Boolean
         Dim Requete As String
-        Requete = "Select * From Utilisateurs WHERE Nom Like '" & Replace(Nom, "'", "''") & "' And Prenom Like '" & Replace(Prenom, "'", "''") & "' And MotdePasse ='" & Replace(MotdePasse, "'", "''") & "'"
+        Requete = "Select * From Utilisateurs WHERE Nom = '" & Replace(Nom, "'", "''") & "' And Prenom = '" & Replace(Prenom, "'", "''") & "' And MotdePasse ='" & Replace(MotdePasse, "'", "''") & "'"
 
         Ouvrir_Tableau_Utilisateurs_Filtrer(Requete)
         If RecordsetUtilisateursFiltrer.EOF Then
@@ -304,7 +306,7 @@ Module Operations_Sur_Tableau_Utilisateurs
             RecordsetUnUtilisateur.Close()
             Return False
         Else
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnUtilisateur.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_Nom.Text = RecordsetUnUtilisateur.Fields("Identification").Value
             FenetreSelectionner.EtiquetteNom.Text = RecordsetUnUtilisateur.Fields("Nom").Value
             FenetreSelectionner.EtiquettePrenom.Text = RecordsetUnUtilisateur.Fields("Prenom").Value
             FenetreSelectionner.EtiquetteMotdePasse.Text = RecordsetUnUtilisateur.Fields("MotdePasse").Value
