@@ -85,11 +85,12 @@ Module Operations_Sur_Tableau_Titres_Annulations
         Ouvrir_Tableau_Titres_Annulations_Filtrer(RequetteFilter)
 
         With RecordsetTitresAnnulationsFiltrer
-            ' An empty result leaves only the top row; otherwise rows are written from row 0 and
-            ' the grid is sized to the record count.
+            ' An empty result leaves only the top row; otherwise rows are written from row 1, below
+            ' the header row, and the grid is sized to the record count plus the header.
             If .EOF = True Then
                 MicrosoftFlexGrid.Rows = 1
             Else
+                i = 1
                 While .EOF = False
                     MicrosoftFlexGrid.Rows = i + 1
                     MicrosoftFlexGrid.TextMatrix(i, 0) = .Fields("Identification").Value
@@ -123,9 +124,8 @@ Module Operations_Sur_Tableau_Titres_Annulations
         With RecordsetTitresAnnulationsFiltrer
             If .EOF = True Then
             Else
-                ' Writing starts on the grid's current last row, so that row is overwritten by the
-                ' first record while the rows above it are kept.
-                i = MicrosoftFlexGrid.Rows - 1
+                ' Writing starts below the grid's current last row, so the rows above are kept.
+                i = MicrosoftFlexGrid.Rows
                 While .EOF = False
                     MicrosoftFlexGrid.Rows = i + 1
                     MicrosoftFlexGrid.TextMatrix(i, 0) = .Fields("Identification").Value
@@ -165,7 +165,7 @@ Module Operations_Sur_Tableau_Titres_Annulations
                 MicrosoftFlexGrid.TextMatrix(4, 1) = ""
             Else
                 While .EOF = False
-                    MicrosoftFlexGrid.Rows = i + 1
+                    MicrosoftFlexGrid.Rows = 5
                     'Identification
                     MicrosoftFlexGrid.TextMatrix(0, 1) = .Fields("Identification").Value
                     MicrosoftFlexGrid.TextMatrix(1, 1) = .Fields("ID_TitrePerceptionEmis").Value
