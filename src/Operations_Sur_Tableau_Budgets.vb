@@ -83,12 +83,12 @@ Module Operations_Sur_Tableau_Budgets
 
     ''' <summary>
     ''' RequetteFilter is run as given and must return the five columns read below. Records fill
-    ''' rows from index 0, so the grid ends with one row per record. With no record, only one row is
-    ''' kept.
+    ''' rows from index 1, below the header row, so the grid ends with one row per record plus the
+    ''' header. With no record, only one row is kept.
     ''' </summary>
     Public Sub Afficher_Tableau_Budgets_Filtrer(ByVal RequetteFilter As String, ByVal MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid)
 
-        Dim IncrementeurLigne As Integer
+        Dim IncrementeurLigne As Integer = 1
 
         Ouvrir_Tableau_Budgets_Filtrer(RequetteFilter)
 
@@ -132,7 +132,7 @@ Module Operations_Sur_Tableau_Budgets
         Else
             With RecordsetUnBudget
                 Do Until .EOF = True
-                    MicrosoftFlexGrid.Rows = IncrementeurLigne + 1
+                    MicrosoftFlexGrid.Rows = 5
                     MicrosoftFlexGrid.set_TextMatrix(0, 1, .Fields("Identification").Value)
                     MicrosoftFlexGrid.set_TextMatrix(1, 1, .Fields("ID_Etablissement").Value)
                     MicrosoftFlexGrid.set_TextMatrix(2, 1, .Fields("AnneeGestion").Value)

@@ -17,8 +17,8 @@ Public Class Budgets
                      Budget(100000, 2019) : Budget(50000, 2019) : Budget(70000, 2018)
                      Ajouter_Un_Detail_Budget(New DetailBudget With {.ID_Budget = "00001", .ID_Article = "00001", .Montant = 1500, .Type = "Depense", .AnneGestion = 2019, .ID_Etablissement = "00001"})
                      Dim Principale = Session()
-                     Assert.Equal(2, Principale.GridBudgets.Rows)
-                     Assert.Equal({"00001", "00002"}, {Principale.GridBudgets.TextMatrix(0, 0), Principale.GridBudgets.TextMatrix(1, 0)})
+                     Assert.Equal(3, Principale.GridBudgets.Rows)
+                     Assert.Equal({"00001", "00002"}, {Principale.GridBudgets.TextMatrix(1, 0), Principale.GridBudgets.TextMatrix(2, 0)})
                      Assert.Equal(0, Principale.GridBudgets.ColWidth(0))
                      Assert.Equal("Budget: " & Chaine_Montant(150000), Principale.CahierGestionEtablissement.TabPages(1).Text)
                      Assert.Contains("00001", Colonne(Principale.GridDetailsBudgets, 0))
@@ -43,7 +43,7 @@ Public Class Budgets
                      Attendre()
                      Assert.Equal({"Taper le montant des recettes"}, Messages)
                      Assert.Equal({180000.0, 200000.0}, {Budget_Etablissement("00001", 2019).Depense, Budget_Etablissement("00001", 2019).Recette})
-                     Assert.Equal("00001", Principale.GridBudgets.TextMatrix(0, 0))
+                     Assert.Equal("00001", Principale.GridBudgets.TextMatrix(1, 0))
                  End Sub)
     End Sub
 
@@ -59,7 +59,7 @@ Public Class Budgets
                               B.ZoneTexteMontantGlobalDepense.Text = "90000"
                               B.BoutonEnregistrer.PerformClick()
                           End Sub)
-                     Cliquer_La_Ligne(Principale.GridBudgets, 1)
+                     Cliquer_La_Ligne(Principale.GridBudgets, 2)
                      Cliquer(Principale.BoutonModifierBudget)
                      Assert.Empty(Messages)
                      Assert.True(Charger_Un_Budget("00002"))
@@ -85,6 +85,7 @@ Public Class Budgets
                               Montants = D.EtiquetteMontantBudgetSizer.Text & " " & D.EtiquetteMontantBudgetReste.Text
                               D.Dispose()
                           End Sub)
+                     Cliquer_La_Ligne(Principale.GridBudgets, 1)
                      Cliquer(Principale.Button9)
                      Assert.Equal(1500.0, Montant_Details_Budget("00001", 2019).Depense)
                  End Sub)
