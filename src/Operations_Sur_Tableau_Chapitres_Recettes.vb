@@ -112,7 +112,7 @@ Module Operations_Sur_Tableau_Chapitres_Recettes
         'Ecrire le code pour ouvrir le tableau Chapitres_Recettes et l'afficher sur le champs "MicrosoftFlexGrid":
         Ouvrir_Tableau_Chapitres_Recettes_Filtrer(RequetteFilter)
 
-        Dim i As Integer
+        Dim i As Integer = 1
 
         If RecordsetChapitresRecettesFiltrer.EOF Then
             ' With no match the grid is cut back to row 0 alone.
@@ -122,7 +122,7 @@ Module Operations_Sur_Tableau_Chapitres_Recettes
         Else
             Do While Not RecordsetChapitresRecettesFiltrer.EOF
                 ' The grid grows one row per record read, so after the loop Rows equals the record
-                ' count. Record k goes into row k-1, starting at row 0.
+                ' count plus the header. Record k goes into row k, starting at row 1.
                 MicrosoftFlexGrid.Rows = i + 1
                 MicrosoftFlexGrid.TextMatrix(i, 0) = RecordsetChapitresRecettesFiltrer.Fields("Identification").Value
                 MicrosoftFlexGrid.TextMatrix(i, 1) = RecordsetChapitresRecettesFiltrer.Fields("ID_Minister").Value
