@@ -87,7 +87,7 @@ Module Operations_Sur_Tableau_Depenses_Horts_Budgetaires
         End With
     End Sub
     Public Sub Afficher_Tableau_Depenses_Horts_Budgetaires_Filtrer(ByVal RequetteFilter As String, ByVal MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid)
-        Dim i As Integer 'Pour definir le nombre de ligne par rapport au nombre d'etablissement
+        Dim i As Integer = 1 'Pour definir le nombre de ligne par rapport au nombre d'etablissement
 
         Call Ouvrir_Tableau_Depenses_Horts_Budgetaires_Filtrer(RequetteFilter)
 
@@ -138,7 +138,7 @@ Module Operations_Sur_Tableau_Depenses_Horts_Budgetaires
             Do While RecordsetUneDepenseHortBudgetaire.EOF = False
 
                 'Definir le nombre de ligne par rapport au nombre d'etablissement
-                MicrosoftFlexGrid.Rows = i + 1
+                MicrosoftFlexGrid.Rows = 7
 
                 'Afficher les Identification's sur le Grid
                 'DepenseHortBudgetaire
