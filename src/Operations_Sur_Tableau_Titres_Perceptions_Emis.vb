@@ -175,7 +175,7 @@ Module Operations_Sur_Tableau_Titres_Perceptions_Emis
         Else
             While Not RecordsetUnTitrePerceptionEmis.EOF
                 cpt = cpt + 1
-                MicrosoftFlexGrid.Rows = cpt + 1
+                MicrosoftFlexGrid.Rows = 7
                 MicrosoftFlexGrid.TextMatrix(0, 1) = RecordsetUnTitrePerceptionEmis.Fields.Item("Identification").Value
                 MicrosoftFlexGrid.TextMatrix(1, 1) = RecordsetUnTitrePerceptionEmis.Fields.Item("ID_Etablissement").Value
                 MicrosoftFlexGrid.TextMatrix(2, 1) = RecordsetUnTitrePerceptionEmis.Fields.Item("ID_ChapitreRecette").Value
