@@ -601,11 +601,11 @@ Public Class FenetreAjouterModifierUnRecouvrement
 
         TITRE_CHAMP_DATE_TITRE = "taper la date du titre"
 
-        ' The title date may lie anywhere from 90 days before to 90 days after today. As above,
-        ' the later bound is passed first.
+        ' The title date may lie anywhere up to 90 days after today, with no lower limit, so an
+        ' older title can still be recovered. As above, the later bound is passed first.
         DERNIERE_DATE_TITRE = DateAdd(DateInterval.Day, 90, Date.Today)
 
-        PREMIERE_DATE_TITRE = DateAdd(DateInterval.Day, -90, Date.Today)
+        PREMIERE_DATE_TITRE = Date.MinValue
 
         TITRE_CHAMP_DATE_TITRE = TITRE_CHAMP_DATE_TITRE & Texte_date(EtiquettedateTitre.Text, DERNIERE_DATE_TITRE, PREMIERE_DATE_TITRE, True, True).Message
 
