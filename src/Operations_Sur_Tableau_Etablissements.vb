@@ -151,22 +151,21 @@ Module Operations_Sur_Tableau_Etablissements
     Public Sub Replace_Identificateur_Etablissement_Sur_Grid(MicrosoftFlexGrid As AxMSFlexGridLib.AxMSFlexGrid, IndexColone As Integer) ' Replacer_Identificateur_Du_Grid
         Dim VraiStatue, TerminerRegroupement As Boolean
         VraiStatue = True
+        TerminerRegroupement = MicrosoftFlexGrid.Rows <= 1
         Dim I As Integer
         While TerminerRegroupement = False
             I = I + 1
             ' Each cell is expected to hold an Identification and is replaced by that
             ' establishment's Id_Minister. Cells that match no row are left unchanged. Counting
             ' starts at row 1, so row 0 is not read.
-            If I < MicrosoftFlexGrid.Rows Then
-                Select Case Charger_Un_Etablissement(MicrosoftFlexGrid.TextMatrix(I, IndexColone))
-                    Case False
-                        TerminerRegroupement = False
-                    Case VraiStatue
-                        MicrosoftFlexGrid.TextMatrix(I, IndexColone) = EtablissementCharger.Id_Minister
-                End Select
-            End If
+            Select Case Charger_Un_Etablissement(MicrosoftFlexGrid.TextMatrix(I, IndexColone))
+                Case False
+                    TerminerRegroupement = False
+                Case VraiStatue
+                    MicrosoftFlexGrid.TextMatrix(I, IndexColone) = EtablissementCharger.Id_Minister
+            End Select
             Select Case I
-                Case Is >= MicrosoftFlexGrid.Rows
+                Case MicrosoftFlexGrid.Rows - 1
                     TerminerRegroupement = True
                 Case Else
                     TerminerRegroupement = False
