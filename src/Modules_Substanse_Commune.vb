@@ -115,10 +115,6 @@ Module Modules_Substanse_Commune
             ' fraction.
             FenetreObject.controls(i).Top = Int(Math.Abs(FenetreObject.controls(i).Top + (FenetreObject.controls(i).Top * ValeurHauteur)))
             i = i + 1
-            Select Case i
-                Case FenetreObject.Controls.Count
-                    Exit Do
-            End Select
         Loop
     End Sub
 #End Region
