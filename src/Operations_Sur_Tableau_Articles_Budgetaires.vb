@@ -586,7 +586,7 @@ Module Operations_Sur_Tableau_Articles_Budgetaires
             Return False
         Else
             ' Les champs de l'article budgétaire
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnArticleBudgetaire.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_Article.Text = RecordsetUnArticleBudgetaire.Fields("Identification").Value
             FenetreSelectionner.EtiquetteID_Chapitre.Text = RecordsetUnArticleBudgetaire.Fields("ID_Chapitre").Value
             FenetreSelectionner.EtiquetteID_Minister.Text = RecordsetUnArticleBudgetaire.Fields("ID_Minister").Value
             FenetreSelectionner.EtiquetteID_Section.Text = RecordsetUnArticleBudgetaire.Fields("ID_Section").Value

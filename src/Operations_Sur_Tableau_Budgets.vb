@@ -277,7 +277,7 @@ Module Operations_Sur_Tableau_Budgets
             With RecordsetBudgetsFiltrer
                 Do Until .EOF = True
                     ListeZoneTexteID_Champs.Items.Add(.Fields("Identification").Value)
-                    ListeZoneTexteChamps.Items.Add(.Fields("").Value)
+                    ListeZoneTexteChamps.Items.Add(.Fields("AnneeGestion").Value)
 
                     .MoveNext()
                     IncrementeurLigne = IncrementeurLigne + 1
@@ -548,7 +548,7 @@ Module Operations_Sur_Tableau_Budgets
             Selection_Un_Budget = False
 
         Else
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnBudget.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_.Text = RecordsetUnBudget.Fields("Identification").Value
             FenetreSelectionner.EtiquetteID_Etablissement.Text = RecordsetUnBudget.Fields("ID_Etablissement").Value
             FenetreSelectionner.EtiquetteAnneeGestion.Text = RecordsetUnBudget.Fields("AnneeGestion").Value
             FenetreSelectionner.EtiquetteMontantGlobalDepense.Text = RecordsetUnBudget.Fields("MontantGlobalDepense").Value
@@ -560,7 +560,7 @@ Module Operations_Sur_Tableau_Budgets
     End Function
 
     ''' <summary>
-    ''' Same as Selection_Un_Budget, but writes the identification to EtiquetteID_ on both branches.
+    ''' Same as Selection_Un_Budget: it writes the identification to EtiquetteID_ on both branches.
     ''' </summary>
     Public Function Selection_Un_Budget_Mixte(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
         'Proceder de cette maniere:

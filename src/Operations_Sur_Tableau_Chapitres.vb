@@ -360,7 +360,7 @@ Module Operations_Sur_Tableau_Chapitres
             RecordsetUnChapitre.Close()
             Return False
         End If
-        FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnChapitre.Fields("Identification").Value
+        FenetreSelectionner.EtiquetteID_Chapitre.Text = RecordsetUnChapitre.Fields("Identification").Value
         FenetreSelectionner.EtiquetteID_Section.Text = RecordsetUnChapitre.Fields("ID_Section").Value
         FenetreSelectionner.EtiquetteID_Minister.Text = RecordsetUnChapitre.Fields("ID_Minister").Value
         FenetreSelectionner.EtiquetteCodification.Text = RecordsetUnChapitre.Fields("Codification").Value

@@ -600,7 +600,7 @@ Module Operations_Sur_Tableau_Chapitres_Recettes
 
         Else
             'Afficher les données du Chapitre recette dans les etiquettes:
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnChapitreRecette.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_ChapitreRecette.Text = RecordsetUnChapitreRecette.Fields("Identification").Value
 
             FenetreSelectionner.EtiquetteID_Minister.Text = RecordsetUnChapitreRecette.Fields("ID_Minister").Value
             FenetreSelectionner.EtiquetteCodification.Text = RecordsetUnChapitreRecette.Fields("Codification").Value

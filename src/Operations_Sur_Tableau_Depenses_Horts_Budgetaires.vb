@@ -192,7 +192,7 @@ Module Operations_Sur_Tableau_Depenses_Horts_Budgetaires
                                                                        ByVal IndexColone As Integer)
         Dim Return_boolean As Boolean = True
         Dim IndexLigne As Integer
-        Dim Fin As Boolean
+        Dim Fin As Boolean = MicrosoftFlexGrid.Rows <= 1
 
         Do While Fin = False
             'Charger la depense que on veut selectionner
@@ -206,7 +206,7 @@ Module Operations_Sur_Tableau_Depenses_Horts_Budgetaires
                 Case Else
             End Select
             Select Case IndexLigne
-                Case MicrosoftFlexGrid.Rows
+                Case MicrosoftFlexGrid.Rows - 1
                     Fin = True
                 Case Else
                     Fin = False
@@ -275,7 +275,7 @@ Module Operations_Sur_Tableau_Depenses_Horts_Budgetaires
 
                 'Definir le nombre de ligne par rapport au nombre d'etablissement
                 ListeZoneTexteID_Champs.Items.Add(RecordsetDepensesHortsBudgetairesFiltrer.Fields("Identification").Value)
-                ListeZoneTexteChamps.Items.Add(RecordsetDepensesHortsBudgetairesFiltrer.Fields("").Value)
+                ListeZoneTexteChamps.Items.Add(RecordsetDepensesHortsBudgetairesFiltrer.Fields("ID_Recette").Value)
 
                 'Incrementer le nombre de ligne par rapport au nombre d'etablissement
                 i = i + 1
@@ -552,7 +552,7 @@ Module Operations_Sur_Tableau_Depenses_Horts_Budgetaires
                 Return False
             Case Else
 
-                FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUneDepenseHortBudgetaire.Fields("Identification").Value
+                FenetreSelectionner.EtiquetteID_.Text = RecordsetUneDepenseHortBudgetaire.Fields("Identification").Value
                 FenetreSelectionner.EtiquetteID_Etablissement.Text = RecordsetUneDepenseHortBudgetaire.Fields("ID_Etablissement").Value
                 FenetreSelectionner.EtiquetteGestion.Text = RecordsetUneDepenseHortBudgetaire.Fields("Gestion").Value
                 FenetreSelectionner.EtiquetteDateSizer.Text = RecordsetUneDepenseHortBudgetaire.Fields("DateSizer").Value

@@ -581,7 +581,7 @@ Module Operations_Sur_Tableau_Details_Budgets
 
             Selection_Un_Detail_Budget = False
         Else
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnDetailBudget.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_ID_Etablissement.Text = RecordsetUnDetailBudget.Fields("Identification").Value
             FenetreSelectionner.EtiquetteID_Budget.Text = RecordsetUnDetailBudget.Fields("ID_Budget").Value
             FenetreSelectionner.EtiquetteID_Section.Text = RecordsetUnDetailBudget.Fields("ID_Section").Value
             FenetreSelectionner.EtiquetteID_Chapitre.Text = RecordsetUnDetailBudget.Fields("ID_Chapitre").Value

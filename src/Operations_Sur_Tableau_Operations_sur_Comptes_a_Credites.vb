@@ -222,7 +222,7 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
             Do While RecordsetOperationssurComptesaCreditesFiltrer.EOF = False
                 With RecordsetOperationssurComptesaCreditesFiltrer
                     ListeZoneTexteID_Champs.Items.Add(.Fields("Identification").Value)
-                    ListeZoneTexteChamps.Items.Add(.Fields("").Value)
+                    ListeZoneTexteChamps.Items.Add(.Fields("ID_CompteaCredite").Value)
 
                     Index = Index + 1
                     .MoveNext()
@@ -409,8 +409,7 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
 
         Call Ouvrir_Operation_sur_Compte_a_Credite(Identification)
 
-        ' The window must expose both EtiquetteID_ and EtiquetteIdentification, as the not-found
-        ' and found branches write different labels; "." marks a missing record.
+        ' Both branches write the identification label EtiquetteID_; "." marks a missing record.
         If RecordsetUneOperationsurCompteaCredite.EOF Then
             FenetreSelectionner.EtiquetteID_.Text = "."
             FenetreSelectionner.EtiquetteID_Etablissement.Text = "."
@@ -424,7 +423,7 @@ Module Operations_Sur_Tableau_Operations_sur_Comptes_a_Credites
         End If
 
         With RecordsetUneOperationsurCompteaCredite
-            FenetreSelectionner.EtiquetteIdentification.Text = .Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_.Text = .Fields("Identification").Value
             FenetreSelectionner.EtiquetteID_Etablissement.Text = .Fields("ID_Etablissement").Value
             FenetreSelectionner.EtiquetteID_Mondat.Text = .Fields("ID_Mondat").Value
             FenetreSelectionner.EtiquetteID_CompteaCredite.Text = .Fields("ID_CompteaCredite").Value

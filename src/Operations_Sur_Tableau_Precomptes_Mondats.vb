@@ -482,9 +482,8 @@ Module Operations_Sur_Tableau_Precomptes_Mondats
         'On charger le pré_comptes_mondat a ajouter à la vue
         Ouvrir_Precompte_Mondat(Identification)
         If RecordsetUnPrecompteMondat.EOF = True Then
-            ' When nothing is found, every label shows ".". The found branch writes the
-            ' Identification to EtiquetteIdentification, so the window must have both that label
-            ' and EtiquetteID_ID_Mondat.
+            ' When nothing is found, every label shows ".". Both branches write the Identification
+            ' label EtiquetteID_ID_Mondat.
             FenetreSelectionner.EtiquetteID_ID_Mondat.Text = "."
             FenetreSelectionner.EtiquetteID_Etablissement.Text = "."
             FenetreSelectionner.EtiquetteID_Mondat.Text = "."
@@ -495,7 +494,7 @@ Module Operations_Sur_Tableau_Precomptes_Mondats
             Selection_Un_Precompte_Mondat = False
         Else
             'sil_existe
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnPrecompteMondat.Fields("Identification").Value
+            FenetreSelectionner.EtiquetteID_ID_Mondat.Text = RecordsetUnPrecompteMondat.Fields("Identification").Value
             FenetreSelectionner.EtiquetteID_Etablissement.Text = RecordsetUnPrecompteMondat.Fields("ID_Etablissement").Value
             FenetreSelectionner.EtiquetteID_Mondat.Text = RecordsetUnPrecompteMondat.Fields("ID_Mondat").Value
             FenetreSelectionner.EtiquetteID_Section.Text = RecordsetUnPrecompteMondat.Fields("ID_Section").Value
@@ -507,7 +506,7 @@ Module Operations_Sur_Tableau_Precomptes_Mondats
         RecordsetUnPrecompteMondat.Close()
     End Function
     ''' <summary>
-    ''' Same as Selection_Un_Precompte_Mondat, but both branches use EtiquetteID_ID_Mondat for the
+    ''' Same as Selection_Un_Precompte_Mondat: both branches use EtiquetteID_ID_Mondat for the
     ''' Identification.
     ''' </summary>
     Function Selection_Un_Precompte_Mondat_Mixte(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean

@@ -750,7 +750,7 @@ Module Operations_Sur_Tableau_Recettes_Horts_Budgetaires
 
         Else
 
-            FenetreSelectionner.EtiquetteIdentification.Text =
+            FenetreSelectionner.EtiquetteID_Recette.Text =
                                                                 RecordsetUneRecetteHortBudgetaire.Fields("Identification").Value
             FenetreSelectionner.EtiquetteID_Rubrique.Text =
                                                                     RecordsetUneRecetteHortBudgetaire.Fields("ID_Rubrique").Value

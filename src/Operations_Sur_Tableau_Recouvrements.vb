@@ -529,7 +529,7 @@ Module Operations_Sur_Tableau_Recouvrements
 
                 Selection_Un_Recouvrement = False
             Else
-                FenetreSelectionner.EtiquetteIdentification.Text = .Fields("Identification").Value
+                FenetreSelectionner.EtiquetteID_TitrePerceptionEmis.Text = .Fields("Identification").Value
                 FenetreSelectionner.EtiquetteID_Etablissement.Text = .Fields("ID_Etablissement").Value
                 FenetreSelectionner.EtiquetteID_TitrePerceptionEmis.Text = .Fields("ID_TitrePerceptionEmis").Value
                 FenetreSelectionner.EtiquetteDateRecouvrement.Text = .Fields("DateRecouvrement").Value

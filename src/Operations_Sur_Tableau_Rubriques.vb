@@ -342,8 +342,8 @@ Module Operations_Sur_Tableau_Rubriques
 
 
     ''' <summary>
-    ''' The window is late-bound. Its controls are looked up by name at run time, and a miss writes
-    ''' EtiquetteID_Rubrique while a hit writes EtiquetteIdentification, so the window needs both.
+    ''' The window is late-bound. Its controls are looked up by name at run time, and a miss and a
+    ''' hit both write EtiquetteID_Rubrique.
     ''' </summary>
     Public Function Selection_Une_Rubrique(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
 
@@ -355,7 +355,7 @@ Module Operations_Sur_Tableau_Rubriques
                 FenetreSelectionner.EtiquetteRubrique.Text = "."
                 Selection_Une_Rubrique = False
             Else
-                FenetreSelectionner.EtiquetteIdentification.Text = .Fields("Identification").Value
+                FenetreSelectionner.EtiquetteID_Rubrique.Text = .Fields("Identification").Value
                 FenetreSelectionner.EtiquetteCodification.Text = .Fields("Codification").Value
                 FenetreSelectionner.EtiquetteRubrique.Text = .Fields("Rubrique").Value
                 Selection_Une_Rubrique = True

@@ -294,7 +294,7 @@ Module Operations_Sur_Tableau_Titres_Annulations
             Else
                 While .EOF = False
                     ListeZoneTexteID_Champs.Items.Add(.Fields("Identification").Value)
-                    ListeZoneTexteChamps.Items.Add(.Fields("").Value)
+                    ListeZoneTexteChamps.Items.Add(.Fields("Numero").Value)
 
                     .MoveNext()
                     Compteur = Compteur + 1
@@ -515,7 +515,7 @@ Module Operations_Sur_Tableau_Titres_Annulations
                 Selection_Un_Titre_Annulation = False
             Else
                 'Charger le Titre d'Annulation
-                FenetreSelectionner.EtiquetteIdentification.Text = .Fields("Identification").Value
+                FenetreSelectionner.EtiquetteID_.Text = .Fields("Identification").Value
                 FenetreSelectionner.EtiquetteID_TitrePerceptionEmis.Text = .Fields("ID_TitrePerceptionEmis").Value
                 FenetreSelectionner.EtiquetteNumero.Text = .Fields("Numero").Value
                 FenetreSelectionner.EtiquetteDateTitre.Text = .Fields("DateTitre").Value

@@ -552,7 +552,7 @@ Module Operations_Sur_Tableau_Titres_Perceptions_Emis
             FenetreSelectionner.EtiquetteMontant.Text = "."
             Selection_Un_Titre_Perception_Emis = False
         Else
-            FenetreSelectionner.EtiquetteIdentification.Text = RecordsetUnTitrePerceptionEmis.Fields.Item("Identification").Value
+            FenetreSelectionner.EtiquetteID_TitrePerceptionEmis.Text = RecordsetUnTitrePerceptionEmis.Fields.Item("Identification").Value
             FenetreSelectionner.EtiquetteID_Etablissement.Text = RecordsetUnTitrePerceptionEmis.Fields.Item("ID_Etablissement").Value
             FenetreSelectionner.EtiquetteID_ChapitreRecette.Text = RecordsetUnTitrePerceptionEmis.Fields.Item("ID_ChapitreRecette").Value
             FenetreSelectionner.EtiquetteNumero.Text = RecordsetUnTitrePerceptionEmis.Fields.Item("Numero").Value
@@ -564,7 +564,7 @@ Module Operations_Sur_Tableau_Titres_Perceptions_Emis
         RecordsetUnTitrePerceptionEmis.Close()
     End Function
     ''' <summary>
-    ''' Same as Selection_Un_Titre_Perception_Emis, except the identifier is always written to
+    ''' Same as Selection_Un_Titre_Perception_Emis: the identifier is always written to
     ''' EtiquetteID_TitrePerceptionEmis.
     ''' </summary>
     Public Function Selection_Un_Titre_Perception_Emis_Mixte(ByVal Identification As String, ByVal FenetreSelectionner As Object) As Boolean
